@@ -1,0 +1,6 @@
+''' <summary>
+''' It never appears, because Startup always calls End.
+''' </summary>
+Public Class Form1
+
+End Class

@@ -1,0 +1,16 @@
+Namespace TelvaLin.Paint
+''' <summary>
+''' Enumeração com os tipos de balão que podem ser configurados para o pincel em formato de balão.
+''' </summary>
+Public Enum BalloonShape
+    ''' <summary>
+    ''' Indica que o balão terá o formado de uma Elipse.
+    ''' </summary>
+    Ellipse = 0
+
+    ''' <summary>
+    ''' Indica que o balão terá o formado de um Retângulo.
+    ''' </summary>
+    Rectangle = 1
+End Enum
+End Namespace
