@@ -597,14 +597,16 @@ namespace TelvaLin.Paint
 			I = 0L;
 			do
 			{
+				// Rounded to a billionth of a pixel, so that float noise (cos 90 degrees is not
+				// exactly 0) cannot lift a whole corner past the next integer and add a column.
 				checked
 				{
-					xCorner[(int)I] = xCorner[(int)I] - xMin;
+					xCorner[(int)I] = Math.Round(xCorner[(int)I] - xMin, 9);
 				}
 
 				checked
 				{
-					yCorner[(int)I] = yCorner[(int)I] - yMin;
+					yCorner[(int)I] = Math.Round(yCorner[(int)I] - yMin, 9);
 				}
 
 				if (Math.Ceiling(xCorner[checked((int)I)]) > DstWidth)
