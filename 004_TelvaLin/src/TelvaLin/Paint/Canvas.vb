@@ -4,6 +4,76 @@ Partial Public Class Canvas
 
 #Region " Windows Form Designer generated code "
 
+    Public Sub New()
+        MyBase.New()
+
+        'This call is required by the Windows Form Designer.
+        InitializeComponent()
+
+    End Sub
+
+    'UserControl overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents HScrollBar1 As System.Windows.Forms.HScrollBar
+    Friend WithEvents VScrollBar1 As System.Windows.Forms.VScrollBar
+    Friend WithEvents cmsMenu As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents AddNewTextToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AddNewImageToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SelectToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ClearSelectionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents UndoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RedoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EditTextToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EditShapeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ChangeImageToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DuplicateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents OrderToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SendToBackToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SendBackwardToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BringForewardToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BringToFrontToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AlignSelectionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AlignXToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AlignRightToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AlignYToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AlignBottomToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents AlignCenterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AlignCenterYToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents AlignWidthToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AlignHeightToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AspectRatioToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MoveCoverToFrontToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ApplyCoverTransparencyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RemoveCoverTransparencyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents DeleteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents btnUndo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnRedo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btnSendToBack As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnSendBackward As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnBringForward As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnBringToFront As System.Windows.Forms.ToolStripButton
+
+    'NOTE: The following procedure is required by the Windows Form Designer
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
@@ -407,6 +477,24 @@ Partial Public Class Canvas
     End Sub
 
 #End Region
+
+    Public Property AllowAddElements As Boolean
+    Public Property AllowClearSelection As Boolean
+    Public Property AllowDelete As Boolean
+    Public Property AllowOrder As Boolean
+    Public Property AnnotatedImage As System.Drawing.Image
+    Public Property BaseColor As String
+    Public Property CurrgAnnotater As Annotater
+    Public Property CustomBackColor As String
+    Public Property CustomColor As Boolean
+    Public Property DeletedList As System.Collections.Generic.List(Of String)
+    Public Property HistoryList As System.Collections.Generic.List(Of String)
+    Public Property Image As System.Drawing.Image
+    Public Property MakingChange As Boolean
+    Public Property ProjectMode As Enums.ProjectModes
+    Public Property SkipHistory As Boolean
+    Public Property Template As String
+    Public Property ZoomFactor As Double
 
 End Class
 

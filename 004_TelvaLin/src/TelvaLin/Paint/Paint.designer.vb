@@ -2,6 +2,29 @@ Namespace TelvaLin.Paint
 Partial Public Class Paint
     Inherits System.Windows.Forms.UserControl
 
+    Public Sub New()
+        MyBase.New()
+
+        'This call is required by the Windows Form Designer.
+        InitializeComponent()
+
+    End Sub
+
+    'UserControl overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim c As New BorderProperties
@@ -1340,6 +1363,119 @@ Partial Public Class Paint
         Me.ResumeLayout(False)
 
     End Sub
+    Friend WithEvents tsHome As System.Windows.Forms.ToolStrip
+    Friend WithEvents btnNewImage As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnOpenImage As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnSave As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnSaveAs As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btnUndo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnRedo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btnAddText As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnAddImage As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnAddShape As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btnDeleteSelectedLayers As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnDuplicateLayer As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnDeleteAllLayers As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnTextEdit As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tbZoom As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripLabel9 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents txtZoom As TelvaLin.Paint.ToolStripTrackBar
+    Friend WithEvents ToolStripButton3 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton7 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton8 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton9 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnFit As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btn100p As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btn075p As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btn050p As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripLabel14 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents txtX As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripLabel15 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents txtY As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents lblPath As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents tsOrder As System.Windows.Forms.ToolStrip
+    Friend WithEvents btnSendToBack As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnBringToFront As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnBackward As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnForeward As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnLeft As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnRight As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnTop As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnBottom As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnMiddX As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnMiddY As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton2 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsGeneral As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripLabel7 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents txtAngle As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripLabel16 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents txtX_ As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripLabel17 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents txtY_ As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripLabel5 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents txtWidth As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripLabel6 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents txtHeight As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents btnKeepRatio As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btnEditSvg As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents BufferedPannel1 As TelvaLin.Paint.BufferedPannel
+    Friend WithEvents tpSettings As System.Windows.Forms.TabControl
+    Friend WithEvents tpTemplate As System.Windows.Forms.TabPage
+    Friend WithEvents ucTemplates As TelvaLin.Paint.ucTheme
+    Friend WithEvents tpProperties As System.Windows.Forms.TabPage
+    Friend WithEvents tpShape As System.Windows.Forms.Panel
+    Friend WithEvents ucS_Border As TelvaLin.Paint.ucBorder
+    Friend WithEvents ucS_Mask As TelvaLin.Paint.ucMask
+    Friend WithEvents ucS_Background As TelvaLin.Paint.ucBackground
+    Friend WithEvents ucS_Image As TelvaLin.Paint.ucImage
+    Friend WithEvents ucS_Colors As TelvaLin.Paint.ucEditSvg
+    Friend WithEvents tpImage As System.Windows.Forms.Panel
+    Friend WithEvents ucI_Border As TelvaLin.Paint.ucBorder
+    Friend WithEvents ucI_Mask As TelvaLin.Paint.ucMask
+    Friend WithEvents ucI_Background As TelvaLin.Paint.ucBackground
+    Friend WithEvents ucI_Image As TelvaLin.Paint.ucImage
+    Friend WithEvents tpText As System.Windows.Forms.Panel
+    Friend WithEvents ucT_Border As TelvaLin.Paint.ucBorder
+    Friend WithEvents ucT_Mask As TelvaLin.Paint.ucMask
+    Friend WithEvents ucT_Background As TelvaLin.Paint.ucBackground
+    Friend WithEvents ucT_Text As TelvaLin.Paint.ucFonts
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents lstLayers As TelvaLin.Paint.LayerListBoxV2
+    Friend WithEvents cvCanvas As TelvaLin.Paint.Canvas
+    Friend WithEvents tsObjects As System.Windows.Forms.ToolStrip
+    Friend WithEvents btnLine As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnCloudeOne As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnCloudeTwo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnCloudeThree As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnRect As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton4 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnRoundRect As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton5 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnHexa As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton6 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnPenta As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton16 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnTriangle As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton17 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnEllipse As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton18 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnCircle As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton19 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton21 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton22 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tpSimpleShape As System.Windows.Forms.Panel
+    Friend WithEvents ucNormalShape As TelvaLin.Paint.ucNormalShape
 
 End Class
 End Namespace
