@@ -12,5 +12,10 @@ Public Enum BalloonShape
     ''' Indica que o balão terá o formado de um Retângulo.
     ''' </summary>
     Rectangle = 1
+
+    ''' <summary>
+    ''' Indica que o balão terá o formato de um Retângulo de cantos arredondados.
+    ''' </summary>
+    RoundedRectangle = 2
 End Enum
 End Namespace

@@ -101,6 +101,13 @@ Public Partial Class ucColorPicker
         colored(_aObject)
     End Sub
 
+    ''' <summary>
+    ''' Shows the colour of the object on the swatch; does nothing when no object is set.
+    ''' </summary>
+    Private Sub colored(ByVal _obj As Annotater)
+        If _obj IsNot Nothing Then btnColor.BackColor = _obj.aColor
+    End Sub
+
     Private Sub tmcolor_Tick(ByVal c As Object, ByVal e As System.EventArgs)
     End Sub
 End Class

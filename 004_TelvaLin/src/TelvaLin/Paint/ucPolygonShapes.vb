@@ -39,8 +39,8 @@ Partial Public Class ucPolygonShapes
                 txtSize.Text = BorderProperties.BorderSize.ToString
                 tbOpacity.Value = BorderProperties.Opacity
                 txtOpacity.Text = tbOpacity.Value.ToString
-                cpcBorder.PickedColor = BorderProperties.BorderColor.ToArgb()
-                cpcFill.PickedColor = BorderProperties.FillColor.ToArgb()
+                cpcBorder.SelectedColor = BorderProperties.BorderColor
+                cpcFill.SelectedColor = BorderProperties.FillColor
                 ' Selects an entry only when the shape's name equals one of the listed strings,
                 ' such as "Rectangle".
                 ComboBox1.SelectedItem = BorderProperties.Shape.ToString
@@ -73,15 +73,15 @@ Partial Public Class ucPolygonShapes
     ''' <summary>
     ''' One handler serves both pickers, so a change in either writes both colours.
     ''' </summary>
-    Private Sub ColorChanged(ByVal selectedColor As Color) Handles cpcBorder.ColorChanged, cpcFill.ColorChanged
+    Private Sub ColorChanged(ByVal sender As Object, ByVal e As ColorEventArgs) Handles cpcBorder.ColorChanged, cpcFill.ColorChanged
 
         If _setProperty Then
             Exit Sub
         End If
         If BorderProperties IsNot Nothing Then
 
-            BorderProperties.FillColor = Color.FromArgb(cpcFill.PickedColor)
-            BorderProperties.BorderColor = Color.FromArgb(cpcBorder.PickedColor)
+            BorderProperties.FillColor = cpcFill.SelectedColor
+            BorderProperties.BorderColor = cpcBorder.SelectedColor
 
 
             RaiseEvent BorderDetailsChanged(Me, New EventArgs)
@@ -149,8 +149,8 @@ Partial Public Class ucPolygonShapes
 
 
     Private Sub btnCancel_Click_1(ByVal sender As Object, ByVal e As EventArgs)
-        cpcBorder.PickedColor = Color.Transparent.ToArgb()
-        cpcFill.PickedColor = Color.Transparent.ToArgb()
+        cpcBorder.SelectedColor = Color.Transparent
+        cpcFill.SelectedColor = Color.Transparent
 
     End Sub
 End Class
