@@ -23,7 +23,8 @@ Public Class EditorScreensTests
     Public Sub PaintShowsItsToolStripsCanvasLayersAndPropertyPanels()
         Dim screen As New TelvaLin.Paint.Paint
         Using Shown(screen)
-            Dim table = Part(Of TableLayoutPanel)(screen, "TableLayoutPanel1")
+            ' The border and simple-shape panels hold their own TableLayoutPanel1: take the screen's.
+            Dim table = Assert.IsType(Of TableLayoutPanel)(screen.Controls("TableLayoutPanel1"))
             Dim canvas = Part(Of Canvas)(screen, "cvCanvas")
             Assert.Equal(New TableLayoutPanelCellPosition(1, 2), table.GetPositionFromControl(canvas))
             Assert.True(canvas.Visible AndAlso canvas.Width > 0 AndAlso canvas.Height > 0)
