@@ -92,6 +92,7 @@ Partial Class ucColorPicker
         'ucColorPicker
         '
         Me.Controls.Add(Me.TableLayoutPanel1)
+        Me.Controls.Add(Me.ecpColor)
         Me.Name = "ucColorPicker"
         Me.Size = New System.Drawing.Size(185, 80)
         Me.TableLayoutPanel1.ResumeLayout(False)

@@ -83,9 +83,10 @@ Public Class ucFilters
     Private Sub txtTransparency_TextChanged(ByVal sender As Object, ByVal e As EventArgs)
         RaiseEvent BorderDetailsChanged(True, False)
     End Sub
-    Private Sub txtSize_TextChanged(ByVal sender As Object, ByVal e As EventArgs)
-        ' Integer.Parse throws on empty or non-numeric text. The value is then clamped to 0..32,
-        ' so "40" becomes 32 and "-3" becomes 0. Obj must be set first.
+    Private Sub txtSize_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles txtSize.TextChanged
+        ' Empty or non-numeric text, or no Obj yet, changes nothing. The value is clamped to 0..32,
+        ' so "40" becomes 32 and "-3" becomes 0.
+        If Me.m_Obj Is Nothing OrElse Not Integer.TryParse(txtSize.Text, Nothing) Then Exit Sub
         Dim pv As Integer = Math.Max(0, Math.Min(32, Integer.Parse(txtSize.Text)))
         ' The event is raised only for a real change, but the slider is resynced either way.
         If Me.m_Obj.StrokeWidth <> pv Then
@@ -97,7 +98,8 @@ Public Class ucFilters
 
     End Sub
 
-    Private Sub txtRadius_TextChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub txtRadius_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles txtRadius.TextChanged
+        If Me.m_Obj Is Nothing OrElse Not Integer.TryParse(txtRadius.Text, Nothing) Then Exit Sub
         Dim pv As Integer = Math.Max(0, Math.Min(10000, Integer.Parse(txtRadius.Text)))
         If Me.m_Obj.Radius <> pv Then
             Me.m_Obj.Radius = pv
@@ -109,10 +111,12 @@ Public Class ucFilters
     End Sub
 
 
-    Private Sub txtOpacity_TextChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub txtOpacity_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles txtOpacity.TextChanged
+        If Me.m_Obj Is Nothing OrElse Not Integer.TryParse(txtOpacity.Text, Nothing) Then Exit Sub
         Dim pv As Integer = Math.Max(0, Math.Min(100, Integer.Parse(txtOpacity.Text)))
-        ' Compared in percent: an Opacity of 0.5 times 100 equals 50.
-        If Me.m_Obj.Opacity * 100 <> pv Then
+        ' Compared in whole percent, as the slider shows it: 0.29 times 100 is 28.999..., which
+        ' rounds to 29.
+        If Math.Round(Me.m_Obj.Opacity * 100) <> pv Then
             ' VB's / divides as floating point, so 45 becomes 0.45, not 0.
             Me.m_Obj.Opacity = pv / 100
 
@@ -121,7 +125,7 @@ Public Class ucFilters
         Me.tbOpacity.Value = Me.m_Obj.Opacity * 100
     End Sub
 
-    Private Sub tbSize_ValueChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub tbSize_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles tbSize.ValueChanged
 
         If Me.m_Obj IsNot Nothing Then
             Me.m_Obj.StrokeWidth = tbSize.Value
@@ -130,7 +134,7 @@ Public Class ucFilters
         End If
 
     End Sub
-    Private Sub tbRadius_ValueChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub tbRadius_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles tbRadius.ValueChanged
 
         If Me.m_Obj IsNot Nothing Then
             Me.m_Obj.Radius = tbRadius.Value
@@ -140,7 +144,7 @@ Public Class ucFilters
 
     End Sub
 
-    Private Sub tbTransparency_ValueChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub tbTransparency_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles tbOpacity.ValueChanged
 
         If Me.m_Obj IsNot Nothing Then
             Me.m_Obj.Opacity = tbOpacity.Value / 100
@@ -190,7 +194,7 @@ Public Class ucFilters
     ''' </summary>
     Private _IsExpanded As Boolean = True
 
-    Private Sub btnCancel_Click(sender As Object, e As EventArgs)
+    Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles btnCancel.Click
         RaiseEvent CloseMe()
 
     End Sub

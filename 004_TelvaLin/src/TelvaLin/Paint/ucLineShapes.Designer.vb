@@ -206,7 +206,7 @@ Partial Class ucLineShapes
         'cpLineType
         '
         Me.cpLineType.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.cpLineType.DrawMode = System.Windows.Forms.DrawMode.OwnerDrawVariable
+        Me.cpLineType.Items.AddRange(New Object() {System.Drawing.Drawing2D.DashStyle.Solid, System.Drawing.Drawing2D.DashStyle.Dash, System.Drawing.Drawing2D.DashStyle.Dot, System.Drawing.Drawing2D.DashStyle.DashDot, System.Drawing.Drawing2D.DashStyle.DashDotDot})
         Me.cpLineType.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cpLineType.Location = New System.Drawing.Point(95, 29)
         Me.cpLineType.Name = "cpLineType"
@@ -242,7 +242,7 @@ Partial Class ucLineShapes
         'cbcStartCap
         '
         Me.cbcStartCap.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.cbcStartCap.DrawMode = System.Windows.Forms.DrawMode.OwnerDrawVariable
+        Me.cbcStartCap.Items.AddRange(New Object() {System.Drawing.Drawing2D.LineCap.Flat, System.Drawing.Drawing2D.LineCap.Square, System.Drawing.Drawing2D.LineCap.Round, System.Drawing.Drawing2D.LineCap.Triangle, System.Drawing.Drawing2D.LineCap.NoAnchor, System.Drawing.Drawing2D.LineCap.SquareAnchor, System.Drawing.Drawing2D.LineCap.RoundAnchor, System.Drawing.Drawing2D.LineCap.DiamondAnchor, System.Drawing.Drawing2D.LineCap.ArrowAnchor})
         Me.cbcStartCap.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cbcStartCap.Location = New System.Drawing.Point(95, 129)
         Me.cbcStartCap.Name = "cbcStartCap"
@@ -263,7 +263,7 @@ Partial Class ucLineShapes
         'cbEndCap
         '
         Me.cbEndCap.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.cbEndCap.DrawMode = System.Windows.Forms.DrawMode.OwnerDrawVariable
+        Me.cbEndCap.Items.AddRange(New Object() {System.Drawing.Drawing2D.LineCap.Flat, System.Drawing.Drawing2D.LineCap.Square, System.Drawing.Drawing2D.LineCap.Round, System.Drawing.Drawing2D.LineCap.Triangle, System.Drawing.Drawing2D.LineCap.NoAnchor, System.Drawing.Drawing2D.LineCap.SquareAnchor, System.Drawing.Drawing2D.LineCap.RoundAnchor, System.Drawing.Drawing2D.LineCap.DiamondAnchor, System.Drawing.Drawing2D.LineCap.ArrowAnchor})
         Me.cbEndCap.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cbEndCap.Location = New System.Drawing.Point(95, 154)
         Me.cbEndCap.Name = "cbEndCap"

@@ -68,7 +68,7 @@ Partial Public Class ucLineShapes
         End With
     End Sub
 
-    Private Sub Changed_BorderColor(ByVal c As System.Object, ByVal e As System.EventArgs)
+    Private Sub Changed_BorderColor(ByVal c As System.Object, ByVal e As System.EventArgs) Handles cpcColor.ColorChanged
         ' Until properties are assigned, control changes are ignored and no change event is
         ' raised.
         If _borderProperties Is Nothing Then Exit Sub
@@ -76,14 +76,14 @@ Partial Public Class ucLineShapes
         RaiseEvent BorderDetailsChanged(Me, "BorderColor")
     End Sub
 
-    Private Sub txtOpacity_TextChanged(ByVal c As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtOpacity_TextChanged(ByVal c As System.Object, ByVal e As System.EventArgs) Handles txtOpacity.TextChanged, tbOpacity.ValueChanged
         If _borderProperties Is Nothing Then Exit Sub
         ' This converts back from the 0 to 100 track bar scale, so a value of 40 is stored as 0.4.
         _borderProperties.BorderTransparency = Me.tbOpacity.Value / 100
         RaiseEvent BorderDetailsChanged(Me, "BorderTransparency")
     End Sub
 
-    Private Sub txtSize_LostFocus(ByVal c As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtSize_LostFocus(ByVal c As System.Object, ByVal e As System.EventArgs) Handles txtSize.LostFocus, tbSize.ValueChanged
         If _borderProperties Is Nothing Then Exit Sub
         _borderProperties.BorderSize = Me.tbSize.Value
         RaiseEvent BorderDetailsChanged(Me, "BorderSize")
@@ -95,25 +95,25 @@ Partial Public Class ucLineShapes
         RaiseEvent BorderDetailsChanged(Me, "FillColor")
     End Sub
 
-    Private Sub lineArrowStyle_Changed(ByVal c As System.Object, ByVal e As System.EventArgs)
+    Private Sub lineArrowStyle_Changed(ByVal c As System.Object, ByVal e As System.EventArgs) Handles cpLineType.SelectedIndexChanged
 
         If _borderProperties Is Nothing Then Exit Sub
-        Me._borderProperties.LineType = Me.cpLineType.SelectedValue
+        Me._borderProperties.LineType = Me.cpLineType.SelectedItem
         RaiseEvent BorderDetailsChanged(Me, "LineType")
     End Sub
 
-    Private Sub lineStartArrowStyle_Changed(ByVal c As System.Object, ByVal e As System.EventArgs)
+    Private Sub lineStartArrowStyle_Changed(ByVal c As System.Object, ByVal e As System.EventArgs) Handles cbcStartCap.SelectedIndexChanged
 
         If _borderProperties Is Nothing Then Exit Sub
-        Me._borderProperties.StartLineCap = Me.cbcStartCap.SelectedValue
+        Me._borderProperties.StartLineCap = Me.cbcStartCap.SelectedItem
         RaiseEvent BorderDetailsChanged(Me, "StartLineCap")
     End Sub
 
 
-    Private Sub lineEndArrowStyle_Changed(ByVal c As System.Object, ByVal e As System.EventArgs)
+    Private Sub lineEndArrowStyle_Changed(ByVal c As System.Object, ByVal e As System.EventArgs) Handles cbEndCap.SelectedIndexChanged
 
         If _borderProperties Is Nothing Then Exit Sub
-        Me._borderProperties.EndLineCap = Me.cbEndCap.SelectedValue
+        Me._borderProperties.EndLineCap = Me.cbEndCap.SelectedItem
         RaiseEvent BorderDetailsChanged(Me, "EndLineCap")
 
 
@@ -128,7 +128,7 @@ Partial Public Class ucLineShapes
     Public Sub Collapse()
     End Sub
 
-    Private Sub ClearColor_Click(ByVal c As System.Object, ByVal e As System.EventArgs)
+    Private Sub ClearColor_Click(ByVal c As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         If _borderProperties Is Nothing Then Exit Sub
         _borderProperties.BorderColor = Color.Transparent
         Me.cpcColor.SelectedColor = Color.Transparent
@@ -139,7 +139,7 @@ Partial Public Class ucLineShapes
         RaiseEvent BorderDetailsChanged(Me, "BorderColor")
     End Sub
 
-    Private Sub Header_Click(ByVal c As System.Object, ByVal e As System.EventArgs)
+    Private Sub Header_Click(ByVal c As System.Object, ByVal e As System.EventArgs) Handles Label6.Click
         Me._collapse = True
     End Sub
 
