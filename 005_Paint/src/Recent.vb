@@ -28,7 +28,7 @@ Public Class Recent
         If InStr(m_RecentPath, ".") = 0 Then m_RecentPath &= ".xml"
 
         ' The path is built by plain concatenation, so AppDir must end with a separator. If the
-        ' file is missing, RecentItems stays Nothing and AddRecentItem does nothing.
+        ' file is missing, RecentItems starts as an empty list.
         If System.IO.File.Exists(AppDir & m_RecentPath) = True Then
 
             Dim Reader As XmlSerializer
@@ -46,7 +46,7 @@ Public Class Recent
 
 #Region " Functions & Method"
 
-    Private RecentList As List(Of RecentItem)
+    Private RecentList As New List(Of RecentItem)
 
     Public Property RecentItems() As List(Of RecentItem)
         Get

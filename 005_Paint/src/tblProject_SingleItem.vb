@@ -17,6 +17,15 @@ Public Class tblProject_SingleItem
     Public Sub New()
     End Sub
     Public Sub New(_mID As Integer)
+        Load(ReadTable(Of tblProject_SingleItem)("tblProject").Find(Function(r) r.ID = _mID))
+    End Sub
+    Private Sub Load(_Item As tblProject_SingleItem)
+        If _Item Is Nothing Then Exit Sub
+        mID = _Item.ID
+        mclmTitle = _Item.clmTitle
+        mclmPath = _Item.clmPath
+        mclmTag = _Item.clmTag
+        mclmPreview = _Item.clmPreview
     End Sub
 
 #End Region
@@ -76,10 +85,21 @@ Public Class tblProject_SingleItem
 #End Region
 
 #Region "Functions & Method"
+    ''' <summary>
+    ''' Replaces the stored record with this ID; a record with ID 0 gets the next free ID first.
+    ''' </summary>
     Public Sub Save()
+        Dim mTable As List(Of tblProject_SingleItem) = ReadTable(Of tblProject_SingleItem)("tblProject")
+        If mID = 0 Then mID = mTable.Select(Function(r) r.ID).DefaultIfEmpty().Max() + 1
+        mTable.RemoveAll(Function(r) r.ID = mID)
+        mTable.Add(Me)
+        WriteTable("tblProject", mTable)
     End Sub
 
     Public Sub Delete()
+        Dim mTable As List(Of tblProject_SingleItem) = ReadTable(Of tblProject_SingleItem)("tblProject")
+        mTable.RemoveAll(Function(r) r.ID = mID)
+        WriteTable("tblProject", mTable)
     End Sub
 #End Region
 

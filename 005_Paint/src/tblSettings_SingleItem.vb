@@ -15,8 +15,16 @@ Public Class tblSettings_SingleItem
     Public Sub New()
     End Sub
     Public Sub New(_mID As Integer)
+        Load(ReadTable(Of tblSettings_SingleItem)("tblSettings").Find(Function(r) r.ID = _mID))
     End Sub
     Public Sub New(_mTitle As String)
+        Load(ReadTable(Of tblSettings_SingleItem)("tblSettings").Find(Function(r) r.clmTitle = _mTitle))
+    End Sub
+    Private Sub Load(_Item As tblSettings_SingleItem)
+        If _Item Is Nothing Then Exit Sub
+        mID = _Item.ID
+        mclmTitle = _Item.clmTitle
+        mclmValue = _Item.clmValue
     End Sub
 #End Region
 
@@ -53,10 +61,21 @@ Public Class tblSettings_SingleItem
 #End Region
 
 #Region "Functions & Method"
+    ''' <summary>
+    ''' Replaces the stored record with this ID; a record with ID 0 gets the next free ID first.
+    ''' </summary>
     Public Sub Save()
+        Dim mTable As List(Of tblSettings_SingleItem) = ReadTable(Of tblSettings_SingleItem)("tblSettings")
+        If mID = 0 Then mID = mTable.Select(Function(r) r.ID).DefaultIfEmpty().Max() + 1
+        mTable.RemoveAll(Function(r) r.ID = mID)
+        mTable.Add(Me)
+        WriteTable("tblSettings", mTable)
     End Sub
 
     Public Sub Delete()
+        Dim mTable As List(Of tblSettings_SingleItem) = ReadTable(Of tblSettings_SingleItem)("tblSettings")
+        mTable.RemoveAll(Function(r) r.ID = mID)
+        WriteTable("tblSettings", mTable)
     End Sub
 #End Region
 

@@ -21,6 +21,16 @@ Public Class tblShapes_SingleItem
     Public Sub New()
     End Sub
     Public Sub New(_mID As Integer)
+        Load(ReadTable(Of tblShapes_SingleItem)("tblShapes").Find(Function(r) r.ID = _mID))
+    End Sub
+    Private Sub Load(_Item As tblShapes_SingleItem)
+        If _Item Is Nothing Then Exit Sub
+        mID = _Item.ID
+        mclmPack = _Item.clmPack
+        mclmTitle = _Item.clmTitle
+        mclmData = _Item.clmData
+        mclmSerialNo = _Item.clmSerialNo
+        mclmPreview = _Item.clmPreview
     End Sub
 
 #End Region
@@ -88,10 +98,21 @@ Public Class tblShapes_SingleItem
 #End Region
 
 #Region "Functions & Method"
+    ''' <summary>
+    ''' Replaces the stored record with this ID; a record with ID 0 gets the next free ID first.
+    ''' </summary>
     Public Sub Save()
+        Dim mTable As List(Of tblShapes_SingleItem) = ReadTable(Of tblShapes_SingleItem)("tblShapes")
+        If mID = 0 Then mID = mTable.Select(Function(r) r.ID).DefaultIfEmpty().Max() + 1
+        mTable.RemoveAll(Function(r) r.ID = mID)
+        mTable.Add(Me)
+        WriteTable("tblShapes", mTable)
     End Sub
 
     Public Sub Delete()
+        Dim mTable As List(Of tblShapes_SingleItem) = ReadTable(Of tblShapes_SingleItem)("tblShapes")
+        mTable.RemoveAll(Function(r) r.ID = mID)
+        WriteTable("tblShapes", mTable)
     End Sub
 #End Region
 

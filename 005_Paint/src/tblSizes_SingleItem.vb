@@ -17,6 +17,16 @@ Public Class tblSizes_SingleItem
     Public Sub New()
     End Sub
     Public Sub New(_mID As Integer)
+        Load(ReadTable(Of tblSizes_SingleItem)("tblSizes").Find(Function(r) r.ID = _mID))
+    End Sub
+    Private Sub Load(_Item As tblSizes_SingleItem)
+        If _Item Is Nothing Then Exit Sub
+        mID = _Item.ID
+        mclmMedia = _Item.clmMedia
+        mclmTitle = _Item.clmTitle
+        mclmSizeW = _Item.clmSizeW
+        mclmSizeH = _Item.clmSizeH
+        mclmPreview = _Item.clmPreview
     End Sub
 
 #End Region
@@ -84,10 +94,21 @@ Public Class tblSizes_SingleItem
 #End Region
 
 #Region "Functions & Method"
+    ''' <summary>
+    ''' Replaces the stored record with this ID; a record with ID 0 gets the next free ID first.
+    ''' </summary>
     Public Sub Save()
+        Dim mTable As List(Of tblSizes_SingleItem) = ReadTable(Of tblSizes_SingleItem)("tblSizes")
+        If mID = 0 Then mID = mTable.Select(Function(r) r.ID).DefaultIfEmpty().Max() + 1
+        mTable.RemoveAll(Function(r) r.ID = mID)
+        mTable.Add(Me)
+        WriteTable("tblSizes", mTable)
     End Sub
 
     Public Sub Delete()
+        Dim mTable As List(Of tblSizes_SingleItem) = ReadTable(Of tblSizes_SingleItem)("tblSizes")
+        mTable.RemoveAll(Function(r) r.ID = mID)
+        WriteTable("tblSizes", mTable)
     End Sub
 #End Region
 

@@ -19,6 +19,18 @@ Public Class tblTemplate_SingleItem
     Public Sub New()
     End Sub
     Public Sub New(_mID As Integer)
+        Load(ReadTable(Of tblTemplate_SingleItem)("tblTemplate").Find(Function(r) r.ID = _mID))
+    End Sub
+    Private Sub Load(_Item As tblTemplate_SingleItem)
+        If _Item Is Nothing Then Exit Sub
+        mID = _Item.ID
+        mclmTitle = _Item.clmTitle
+        mclmSizeW = _Item.clmSizeW
+        mclmSizeH = _Item.clmSizeH
+        mclmMedia = _Item.clmMedia
+        mclmPreview = _Item.clmPreview
+        mclmProject = _Item.clmProject
+        mclmSerialNo = _Item.clmSerialNo
     End Sub
 
 #End Region
@@ -108,10 +120,21 @@ Public Class tblTemplate_SingleItem
 #End Region
 
 #Region "Functions & Method"
+    ''' <summary>
+    ''' Replaces the stored record with this ID; a record with ID 0 gets the next free ID first.
+    ''' </summary>
     Public Sub Save()
+        Dim mTable As List(Of tblTemplate_SingleItem) = ReadTable(Of tblTemplate_SingleItem)("tblTemplate")
+        If mID = 0 Then mID = mTable.Select(Function(r) r.ID).DefaultIfEmpty().Max() + 1
+        mTable.RemoveAll(Function(r) r.ID = mID)
+        mTable.Add(Me)
+        WriteTable("tblTemplate", mTable)
     End Sub
 
     Public Sub Delete()
+        Dim mTable As List(Of tblTemplate_SingleItem) = ReadTable(Of tblTemplate_SingleItem)("tblTemplate")
+        mTable.RemoveAll(Function(r) r.ID = mID)
+        WriteTable("tblTemplate", mTable)
     End Sub
 #End Region
 

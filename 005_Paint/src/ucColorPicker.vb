@@ -88,7 +88,7 @@ Public Class ucColorPicker
             ' While the transparent box is checked, any picked color is replaced by
             ' Color.Transparent.
             If chkTransparent.Checked = False Then
-                btnColor.BackColor = ecpColor.Color
+                btnColor.BackColor = ecpColor.SelectedColor
             Else
                 btnColor.BackColor = Color.Transparent
             End If
