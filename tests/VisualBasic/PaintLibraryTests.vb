@@ -114,9 +114,15 @@ Public Class PaintRecordTests
 
 End Class
 
+<CollectionDefinition("ColorDialog", DisableParallelization:=True)>
+Public Class ColorDialogCollection
+End Class
+
 ''' <summary>
-''' 005's colour picker driven through its own controls on a shown form.
+''' 005's colour picker driven through its own controls on a shown form. Its colour dialog is
+''' modal, so these run alone: beside other tests' windows Mono's message loop can stall.
 ''' </summary>
+<Collection("ColorDialog")>
 Public Class PaintColorPickerTests
     Implements IDisposable
 
@@ -134,13 +140,32 @@ Public Class PaintColorPickerTests
         Return DirectCast(mPicker.Controls.Find(_Name, True).Single(), T)
     End Function
 
+    ''' <summary>
+    ''' Picks _c in ecpColor as a user does: its colour dialog opens on _c and OK is pressed.
+    ''' </summary>
+    Private Sub Pick(_c As Color)
+        Dim ecp As EyedropColorPicker = Part(Of EyedropColorPicker)("ecpColor")
+        ecp.SelectedColor = _c
+        Using tmr As New Timer With {.Interval = 50}
+            AddHandler tmr.Tick, Sub()
+                                     Dim dlg As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Modal)
+                                     If dlg Is Nothing Then Return
+                                     tmr.Stop()
+                                     Dim ok As Button = dlg.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.Text = "OK")
+                                     If ok IsNot Nothing Then ok.PerformClick() Else dlg.Close()
+                                 End Sub
+            tmr.Start()
+            ecp.UpdateColor()
+        End Using
+    End Sub
+
     <Fact>
     Public Sub PickedColourSetsTheSwatchAndRaisesColorChangedUnlessLoading()
-        Part(Of EyedropColorPicker)("ecpColor").SelectedColor = Color.Red
+        Pick(Color.Red)
         Assert.Equal({Color.Red}, mRaised)
         Assert.Equal(Color.Red, mPicker.SelectedColor)
         mPicker.IsLoding = True
-        Part(Of EyedropColorPicker)("ecpColor").SelectedColor = Color.Blue
+        Pick(Color.Blue)
         Assert.Equal({Color.Red}, mRaised)
         Assert.Equal(Color.Red, mPicker.SelectedColor)
     End Sub
@@ -150,7 +175,7 @@ Public Class PaintColorPickerTests
         Part(Of CheckBox)("chkTransparent").Checked = True
         Assert.Equal(Color.Transparent, mPicker.SelectedColor)
         Assert.Empty(mRaised)
-        Part(Of EyedropColorPicker)("ecpColor").SelectedColor = Color.Green
+        Pick(Color.Green)
         Assert.Equal({Color.Transparent}, mRaised)
         Assert.Equal(Color.Transparent, mPicker.SelectedColor)
     End Sub
