@@ -163,6 +163,7 @@ Public Class PropertyPanelTests
 
     <Fact>
     Public Sub ObjectsListsTheSvgFilesOfTheChosenFolderAndRaisesTheClickedPath()
+        PaintDataFolder.Use()
         Dim name = "Shapes " & Guid.NewGuid().ToString("N")
         Dim folder = TelvaLin.Toolbox.AppDir & name
         Directory.CreateDirectory(folder)
