@@ -193,3 +193,29 @@ Public Class PaintColorPickerTests
     End Sub
 
 End Class
+
+''' <summary>
+''' ShowDevMessage's message box, answered from a timer as a user would press a button. Modal too,
+''' so it runs with the colour dialog tests.
+''' </summary>
+<Collection("ColorDialog")>
+Public Class PaintDevMessageTests
+
+    <Fact>
+    Public Sub ShowDevMessageShowsTheTextAndReturnsTheButtonPressed()
+        Dim shown As String = Nothing
+        Using tmr As New Timer With {.Interval = 50}
+            AddHandler tmr.Tick, Sub()
+                                     Dim box As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Modal)
+                                     If box Is Nothing Then Return
+                                     tmr.Stop()
+                                     shown = box.Text & "|" & String.Join("|", box.Controls.Cast(Of Control).Select(Function(c) c.Text))
+                                     box.Controls.OfType(Of Button).Single(Function(b) b.Text = "No").PerformClick()
+                                 End Sub
+            tmr.Start()
+            Assert.Equal(DialogResult.No, ShowDevMessage("Dev", "Not yet", MessageBoxButtons.YesNo))
+        End Using
+        Assert.Equal("Dev|Yes|No", shown)
+    End Sub
+
+End Class
