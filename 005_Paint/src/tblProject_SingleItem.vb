@@ -5,6 +5,7 @@ Imports TelvaLin.Paint
 ''' given, with no checks.
 ''' </summary>
 Public Class tblProject_SingleItem
+    Implements ITableRecord
 #Region "Private Members"
     Private mID As Int32
     Private mclmTitle As String
@@ -34,7 +35,7 @@ Public Class tblProject_SingleItem
     ''' <summary>
     ''' Defaults to 0 until assigned through this setter.
     ''' </summary>
-    Public Property ID() As Int32
+    Public Property ID() As Int32 Implements ITableRecord.ID
         Get
             Return mID
         End Get
@@ -89,17 +90,11 @@ Public Class tblProject_SingleItem
     ''' Replaces the stored record with this ID; a record with ID 0 gets the next free ID first.
     ''' </summary>
     Public Sub Save()
-        Dim mTable As List(Of tblProject_SingleItem) = ReadTable(Of tblProject_SingleItem)("tblProject")
-        If mID = 0 Then mID = mTable.Select(Function(r) r.ID).DefaultIfEmpty().Max() + 1
-        mTable.RemoveAll(Function(r) r.ID = mID)
-        mTable.Add(Me)
-        WriteTable("tblProject", mTable)
+        SaveRecord("tblProject", Me)
     End Sub
 
     Public Sub Delete()
-        Dim mTable As List(Of tblProject_SingleItem) = ReadTable(Of tblProject_SingleItem)("tblProject")
-        mTable.RemoveAll(Function(r) r.ID = mID)
-        WriteTable("tblProject", mTable)
+        DeleteRecord(Of tblProject_SingleItem)("tblProject", mID)
     End Sub
 #End Region
 

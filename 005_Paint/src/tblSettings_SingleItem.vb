@@ -5,6 +5,7 @@ Imports TelvaLin.Paint
 ''' the caller.
 ''' </summary>
 Public Class tblSettings_SingleItem
+    Implements ITableRecord
 #Region "Members"
     Private mID As Int32
     Private mclmTitle As String
@@ -29,7 +30,7 @@ Public Class tblSettings_SingleItem
 #End Region
 
 #Region "Public Property"
-    Public Property ID() As Int32
+    Public Property ID() As Int32 Implements ITableRecord.ID
         Get
             Return mID
         End Get
@@ -65,17 +66,11 @@ Public Class tblSettings_SingleItem
     ''' Replaces the stored record with this ID; a record with ID 0 gets the next free ID first.
     ''' </summary>
     Public Sub Save()
-        Dim mTable As List(Of tblSettings_SingleItem) = ReadTable(Of tblSettings_SingleItem)("tblSettings")
-        If mID = 0 Then mID = mTable.Select(Function(r) r.ID).DefaultIfEmpty().Max() + 1
-        mTable.RemoveAll(Function(r) r.ID = mID)
-        mTable.Add(Me)
-        WriteTable("tblSettings", mTable)
+        SaveRecord("tblSettings", Me)
     End Sub
 
     Public Sub Delete()
-        Dim mTable As List(Of tblSettings_SingleItem) = ReadTable(Of tblSettings_SingleItem)("tblSettings")
-        mTable.RemoveAll(Function(r) r.ID = mID)
-        WriteTable("tblSettings", mTable)
+        DeleteRecord(Of tblSettings_SingleItem)("tblSettings", mID)
     End Sub
 #End Region
 

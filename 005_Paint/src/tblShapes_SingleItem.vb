@@ -4,6 +4,7 @@ Imports TelvaLin.Paint
 ''' One shape record holding a pack name, title, data text, serial number and preview bytes.
 ''' </summary>
 Public Class tblShapes_SingleItem
+    Implements ITableRecord
 #Region "Private Members"
     Private mID As Int32
     Private mclmPack As String
@@ -36,7 +37,7 @@ Public Class tblShapes_SingleItem
 #End Region
 
 #Region "Public Property"
-    Public Property ID() As Int32
+    Public Property ID() As Int32 Implements ITableRecord.ID
         Get
             Return mID
         End Get
@@ -102,17 +103,11 @@ Public Class tblShapes_SingleItem
     ''' Replaces the stored record with this ID; a record with ID 0 gets the next free ID first.
     ''' </summary>
     Public Sub Save()
-        Dim mTable As List(Of tblShapes_SingleItem) = ReadTable(Of tblShapes_SingleItem)("tblShapes")
-        If mID = 0 Then mID = mTable.Select(Function(r) r.ID).DefaultIfEmpty().Max() + 1
-        mTable.RemoveAll(Function(r) r.ID = mID)
-        mTable.Add(Me)
-        WriteTable("tblShapes", mTable)
+        SaveRecord("tblShapes", Me)
     End Sub
 
     Public Sub Delete()
-        Dim mTable As List(Of tblShapes_SingleItem) = ReadTable(Of tblShapes_SingleItem)("tblShapes")
-        mTable.RemoveAll(Function(r) r.ID = mID)
-        WriteTable("tblShapes", mTable)
+        DeleteRecord(Of tblShapes_SingleItem)("tblShapes", mID)
     End Sub
 #End Region
 

@@ -4,6 +4,7 @@ Imports TelvaLin.Paint
 ''' One page size record holding a media name, title, width, height and preview bytes.
 ''' </summary>
 Public Class tblSizes_SingleItem
+    Implements ITableRecord
 #Region "Private Members"
     Private mID As Int32
     Private mclmMedia As String
@@ -32,7 +33,7 @@ Public Class tblSizes_SingleItem
 #End Region
 
 #Region "Public Property"
-    Public Property ID() As Int32
+    Public Property ID() As Int32 Implements ITableRecord.ID
         Get
             Return mID
         End Get
@@ -98,17 +99,11 @@ Public Class tblSizes_SingleItem
     ''' Replaces the stored record with this ID; a record with ID 0 gets the next free ID first.
     ''' </summary>
     Public Sub Save()
-        Dim mTable As List(Of tblSizes_SingleItem) = ReadTable(Of tblSizes_SingleItem)("tblSizes")
-        If mID = 0 Then mID = mTable.Select(Function(r) r.ID).DefaultIfEmpty().Max() + 1
-        mTable.RemoveAll(Function(r) r.ID = mID)
-        mTable.Add(Me)
-        WriteTable("tblSizes", mTable)
+        SaveRecord("tblSizes", Me)
     End Sub
 
     Public Sub Delete()
-        Dim mTable As List(Of tblSizes_SingleItem) = ReadTable(Of tblSizes_SingleItem)("tblSizes")
-        mTable.RemoveAll(Function(r) r.ID = mID)
-        WriteTable("tblSizes", mTable)
+        DeleteRecord(Of tblSizes_SingleItem)("tblSizes", mID)
     End Sub
 #End Region
 

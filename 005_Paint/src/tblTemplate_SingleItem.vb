@@ -4,6 +4,7 @@ Imports TelvaLin.Paint
 ''' serial number.
 ''' </summary>
 Public Class tblTemplate_SingleItem
+    Implements ITableRecord
 #Region "Private Members"
     Private mID As Int32
     Private mclmTitle As String
@@ -37,7 +38,7 @@ Public Class tblTemplate_SingleItem
 
 
 #Region "Public Property"
-    Public Property ID() As Int32
+    Public Property ID() As Int32 Implements ITableRecord.ID
         Get
             Return mID
         End Get
@@ -124,17 +125,11 @@ Public Class tblTemplate_SingleItem
     ''' Replaces the stored record with this ID; a record with ID 0 gets the next free ID first.
     ''' </summary>
     Public Sub Save()
-        Dim mTable As List(Of tblTemplate_SingleItem) = ReadTable(Of tblTemplate_SingleItem)("tblTemplate")
-        If mID = 0 Then mID = mTable.Select(Function(r) r.ID).DefaultIfEmpty().Max() + 1
-        mTable.RemoveAll(Function(r) r.ID = mID)
-        mTable.Add(Me)
-        WriteTable("tblTemplate", mTable)
+        SaveRecord("tblTemplate", Me)
     End Sub
 
     Public Sub Delete()
-        Dim mTable As List(Of tblTemplate_SingleItem) = ReadTable(Of tblTemplate_SingleItem)("tblTemplate")
-        mTable.RemoveAll(Function(r) r.ID = mID)
-        WriteTable("tblTemplate", mTable)
+        DeleteRecord(Of tblTemplate_SingleItem)("tblTemplate", mID)
     End Sub
 #End Region
 
