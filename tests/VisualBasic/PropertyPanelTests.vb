@@ -84,6 +84,15 @@ Public Class PropertyPanelTests
             .LineType = DashStyle.Dot : .EndLineCap = LineCap.ArrowAnchor
         End With
         Dim panel As New ucLineShapes With {.Obj = obj}
+        ' Every control stands in a cell of its own in the table, inside the panel.
+        Dim table = Part(Of TableLayoutPanel)(panel, "TableLayoutPanel1")
+        For Each member In {"Label6", "Label1", "cpLineType", "CustomLabel3", "cpcColor", "Label2", "txtOpacity", "tbOpacity", "Label3", "txtSize", "tbSize", "cbcStartCap", "cbEndCap", "btnCancel", "Label5"}
+            Dim child = Part(Of Control)(panel, member)
+            Assert.Same(table, child.Parent)
+            Dim bounds = child.Bounds
+            bounds.Offset(table.Location)
+            Assert.True(panel.ClientRectangle.Contains(bounds), member & " " & bounds.ToString)
+        Next
         Dim cpcColor = Part(Of ucColorPicker)(panel, "cpcColor"), tbOpacity = Part(Of gTrackBar)(panel, "tbOpacity"), tbSize = Part(Of gTrackBar)(panel, "tbSize")
         Dim cpLineType = Part(Of ComboBox)(panel, "cpLineType"), cbcStartCap = Part(Of ComboBox)(panel, "cbcStartCap"), cbEndCap = Part(Of ComboBox)(panel, "cbEndCap")
         Assert.Equal(Color.Red, cpcColor.SelectedColor)

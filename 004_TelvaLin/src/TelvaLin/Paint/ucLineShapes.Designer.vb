@@ -135,17 +135,37 @@ Partial Class ucLineShapes
         Me.TableLayoutPanel1.ColumnCount = 2
         Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 40.0!))
         Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 60.0!))
+        Me.TableLayoutPanel1.Controls.Add(Me.Label6, 0, 0)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label1, 0, 1)
+        Me.TableLayoutPanel1.Controls.Add(Me.cpLineType, 1, 1)
+        Me.TableLayoutPanel1.Controls.Add(Me.CustomLabel3, 0, 2)
+        Me.TableLayoutPanel1.Controls.Add(Me.cpcColor, 1, 2)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label2, 0, 3)
+        Me.TableLayoutPanel1.Controls.Add(Me.txtOpacity, 1, 3)
+        Me.TableLayoutPanel1.Controls.Add(Me.tbOpacity, 0, 4)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label3, 0, 5)
+        Me.TableLayoutPanel1.Controls.Add(Me.txtSize, 1, 5)
+        Me.TableLayoutPanel1.Controls.Add(Me.tbSize, 0, 6)
+        Me.TableLayoutPanel1.Controls.Add(Me.cbcStartCap, 1, 7)
+        Me.TableLayoutPanel1.Controls.Add(Me.cbEndCap, 1, 8)
+        Me.TableLayoutPanel1.Controls.Add(Me.btnCancel, 0, 9)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label5, 0, 10)
         Me.TableLayoutPanel1.Location = New System.Drawing.Point(1, 25)
         Me.TableLayoutPanel1.Margin = New System.Windows.Forms.Padding(0)
         Me.TableLayoutPanel1.Name = "TableLayoutPanel1"
-        Me.TableLayoutPanel1.RowCount = 6
+        Me.TableLayoutPanel1.RowCount = 11
+        Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 25.0!))
+        Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 25.0!))
+        Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 50.0!))
         Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 25.0!))
         Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 25.0!))
         Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 25.0!))
         Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 25.0!))
         Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 25.0!))
         Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 25.0!))
-        Me.TableLayoutPanel1.Size = New System.Drawing.Size(142, 150)
+        Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 25.0!))
+        Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 25.0!))
+        Me.TableLayoutPanel1.Size = New System.Drawing.Size(142, 300)
         Me.TableLayoutPanel1.TabIndex = 22
         '
         'Label6
@@ -254,8 +274,7 @@ Partial Class ucLineShapes
         Me.cpcColor.BackColor = System.Drawing.Color.Transparent
         Me.cpcColor.Dock = System.Windows.Forms.DockStyle.Fill
         Me.cpcColor.Location = New System.Drawing.Point(95, 54)
-        Me.cpcColor.MaximumSize = New System.Drawing.Size(0, 15)
-        Me.cpcColor.MinimumSize = New System.Drawing.Size(50, 15)
+        Me.cpcColor.MinimumSize = New System.Drawing.Size(50, 45)
         Me.cpcColor.Name = "cpcColor"
         Me.cpcColor.Size = New System.Drawing.Size(50, 15)
         Me.cpcColor.TabIndex = 23
@@ -272,14 +291,9 @@ Partial Class ucLineShapes
         '
         'ucLineShapes
         '
-        Me.Controls.Add(Me.txtSize)
-        Me.Controls.Add(Me.txtOpacity)
-        Me.Controls.Add(Me.tbSize)
-        Me.Controls.Add(Me.tbOpacity)
-        Me.Controls.Add(Me.btnCancel)
         Me.Controls.Add(Me.TableLayoutPanel1)
         Me.Name = "ucLineShapes"
-        Me.Size = New System.Drawing.Size(144, 175)
+        Me.Size = New System.Drawing.Size(144, 325)
         Me.TableLayoutPanel1.ResumeLayout(False)
         Me.TableLayoutPanel1.PerformLayout()
         Me.ResumeLayout(False)
