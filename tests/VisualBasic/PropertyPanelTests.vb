@@ -84,7 +84,7 @@ Public Class PropertyPanelTests
             .LineType = DashStyle.Dot : .EndLineCap = LineCap.ArrowAnchor
         End With
         Dim panel As New ucLineShapes With {.Obj = obj}
-        ' Every control stands in a cell of its own in the table, inside the panel.
+        ' Every control stands in the table, inside the panel.
         Dim table = Part(Of TableLayoutPanel)(panel, "TableLayoutPanel1")
         For Each member In {"Label6", "Label1", "cpLineType", "CustomLabel3", "cpcColor", "Label2", "txtOpacity", "tbOpacity", "Label3", "txtSize", "tbSize", "cbcStartCap", "cbEndCap", "btnCancel", "Label5"}
             Dim child = Part(Of Control)(panel, member)
