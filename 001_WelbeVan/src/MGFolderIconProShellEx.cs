@@ -42,8 +42,7 @@ namespace WelbeVan
         private Point MousePos;
 
         /// <summary>
-        /// Paths accumulate across menu builds on this instance and are never removed, so earlier
-        /// selections stay in the list; duplicates are skipped.
+        /// The paths of the current selection, rebuilt on every menu build; duplicates are skipped.
         /// </summary>
         private List<string> _List = new List<string>(0);
 
@@ -98,8 +97,9 @@ namespace WelbeVan
             // position written to the command file is where the right-click happened.
             MousePos = Control.MousePosition;
             int numItems = SelectedItemPaths.Count();
-            // SelectedItemPaths is enumerated once per index here; each path is added only if not
-            // already present.
+            // SelectedItemPaths is enumerated once per index here; the list starts empty, so only
+            // this selection is written, and each path is added only if not already present.
+            _List.Clear();
             for (int i = 0; i < numItems; i++)
                 if (!(_List.Contains(SelectedItemPaths.ElementAtOrDefault(i))))
                     _List.Add(SelectedItemPaths.ElementAtOrDefault(i));

@@ -101,6 +101,8 @@ namespace FENTEDOR.FolderIcon
             // The cursor position is captured when the menu is built, not when the item is
             // clicked, so the companion application gets the right-click location.
             MousePos = Control.MousePosition;
+            // Only the current selection is handed on, so the list starts empty on every build.
+            _List.Clear();
             // Arithmetic in this block throws on overflow instead of wrapping.
             checked
             {

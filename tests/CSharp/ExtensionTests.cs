@@ -30,15 +30,25 @@ namespace FolderIcon.Tests
             Directory.Delete(mRoot, true);
         }
 
-        /// <summary>Selects a, b and a again, checks the one item and clicks it; returns the file's expected text.</summary>
-        private string Click(SharpContextMenu _Extension, string _Text)
+        /// <summary>Selects _Paths, checks the one item and clicks it; returns the file's expected text.</summary>
+        private string Click(SharpContextMenu _Extension, string _Text, params string[] _Paths)
         {
-            ContextMenuStrip menu = _Extension.QueryContextMenu(new[] { mA, mB, mA });
+            ContextMenuStrip menu = _Extension.QueryContextMenu(_Paths);
             ToolStripItem item = Assert.Single(menu.Items.Cast<ToolStripItem>());
             Assert.Equal(_Text, item.Text);
             Assert.NotNull(item.Image);
             item.PerformClick();
-            return Control.MousePosition.X + ";" + Control.MousePosition.Y + "\r\n" + mA + "\r\n" + mB;
+            return Control.MousePosition.X + ";" + Control.MousePosition.Y + "\r\n" + string.Join("\r\n", _Paths.Distinct());
+        }
+
+        /// <summary>The one hand-off file that has appeared in the temp folder since _Before; read and deleted.</summary>
+        private string TakeHandOff(string[] _Before)
+        {
+            string handOff = Assert.Single(Directory.GetFiles(Path.GetTempPath()).Except(_Before),
+                f => Path.GetFileName(f).Length == 12 && File.ReadAllText(f).Contains(mRoot));
+            string text = File.ReadAllText(handOff);
+            File.Delete(handOff);
+            return text;
         }
 
         [Fact]
@@ -48,20 +58,24 @@ namespace FolderIcon.Tests
             Environment.SetEnvironmentVariable("XDG_DATA_HOME", data);
             string folder = Directory.CreateDirectory(Path.Combine(data, "TelvaLin Global Ltd", "FENTEDOR Folder Icon Pro")).FullName;
             Assert.Equal(data, Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData));
-            string expected = Click(new WelbeVan.MGFolderIconProShellEx(), "Folder Icon Pro 5.0");
+            var extension = new WelbeVan.MGFolderIconProShellEx();
+            string expected = Click(extension, "Folder Icon Pro 5.0", mA, mB, mA);
+            Assert.Equal(expected, File.ReadAllText(Path.Combine(folder, "Command.mst_cmd")));
+            // A later right-click on the same extension hands on that selection alone.
+            expected = Click(extension, "Folder Icon Pro 5.0", mB);
             Assert.Equal(expected, File.ReadAllText(Path.Combine(folder, "Command.mst_cmd")));
         }
 
         [Fact]
         public void FentedorWritesThePointerAndEachFolderOnceToANewTempFile()
         {
+            var extension = new FENTEDOR.FolderIcon.MGFolderIconProShellEx();
             string[] before = Directory.GetFiles(Path.GetTempPath());
-            string expected = Click(new FENTEDOR.FolderIcon.MGFolderIconProShellEx(), "Change Folder Icon (v7)");
-            string handOff = Assert.Single(Directory.GetFiles(Path.GetTempPath()).Except(before),
-                f => Path.GetFileName(f).Length == 12 && File.ReadAllText(f).Contains(mRoot));
-            string text = File.ReadAllText(handOff);
-            File.Delete(handOff);
-            Assert.Equal(expected, text);
+            string expected = Click(extension, "Change Folder Icon (v7)", mA, mB, mA);
+            Assert.Equal(expected, TakeHandOff(before));
+            // A later right-click on the same extension hands on that selection alone.
+            expected = Click(extension, "Change Folder Icon (v7)", mB);
+            Assert.Equal(expected, TakeHandOff(before));
         }
 
         [Fact]
