@@ -171,6 +171,7 @@ namespace FENTEDOR.FolderIcon
                 // single argument.
                 processStartInfo.Arguments = "\"" + path + "\"";
                 process.Start();
+                process.Dispose();
             }
             catch (Exception ex)
             {
