@@ -36,8 +36,11 @@ Public Class Recent
             Reader = New XmlSerializer(GetType(List(Of RecentItem)))
             File = New FileStream((AppDir & m_RecentPath),
              FileMode.Open)
-            RecentItems = Reader.Deserialize(File)
-            File.Close()
+            Try
+                RecentItems = Reader.Deserialize(File)
+            Finally
+                File.Close()
+            End Try
         End If
 
     End Sub
@@ -97,8 +100,11 @@ Public Class Recent
         Writer = New XmlSerializer(GetType(List(Of RecentItem)))
         File = New FileStream((AppDir & m_RecentPath),
          FileMode.Create)
-        Writer.Serialize(File, RecentItems)
-        File.Close()
+        Try
+            Writer.Serialize(File, RecentItems)
+        Finally
+            File.Close()
+        End Try
 
     End Sub
 
