@@ -97,11 +97,12 @@ Public Class ucColorPicker
     End Sub
 
     ''' <summary>
-    ''' Runs on both checking and unchecking, and either way sets the swatch to transparent without
-    ''' raising ColorChanged.
+    ''' Checking sets the swatch to transparent and unchecking brings back the picked color; either
+    ''' way ColorChanged tells of it, unless loading.
     ''' </summary>
     Private Sub chkTransparent_CheckedChanged(sender As Object, e As EventArgs) Handles chkTransparent.CheckedChanged
-        mColorChanged(Color.Transparent)
+        mColorChanged(If(chkTransparent.Checked, Color.Transparent, ecpColor.SelectedColor))
+        If mDo_Event Then RaiseEvent ColorChanged(btnColor.BackColor)
     End Sub
 
 #End Region

@@ -171,13 +171,17 @@ Public Class PaintColorPickerTests
     End Sub
 
     <Fact>
-    Public Sub WithTransparentCheckedSwatchAndEventCarryTransparent()
-        Part(Of CheckBox)("chkTransparent").Checked = True
+    Public Sub WithTransparentCheckedSwatchAndEventCarryTransparentAndUncheckingBringsThePickBack()
+        Dim transparent = Part(Of CheckBox)("chkTransparent")
+        transparent.Checked = True
         Assert.Equal(Color.Transparent, mPicker.SelectedColor)
-        Assert.Empty(mRaised)
-        Pick(Color.Green)
         Assert.Equal({Color.Transparent}, mRaised)
+        Pick(Color.Green)
+        Assert.Equal({Color.Transparent, Color.Transparent}, mRaised)
         Assert.Equal(Color.Transparent, mPicker.SelectedColor)
+        transparent.Checked = False
+        Assert.Equal(Color.Green, mPicker.SelectedColor)
+        Assert.Equal({Color.Transparent, Color.Transparent, Color.Green}, mRaised)
     End Sub
 
     <Fact>
