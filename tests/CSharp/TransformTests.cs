@@ -32,6 +32,39 @@ public class TransformTests
     }
 
     [Fact]
+    public void RotatingOntoABackgroundFillsTheCornersAndBlendsTheEdges()
+    {
+        Bitmap src = Solid(4, 4, Color.Red);
+        double angle = 45.0;
+        Color bg = Color.White;
+        Bitmap dst = Transform.Rotate(ref src, ref angle, null, ref bg);
+        Assert.Equal(new Size(6, 6), dst.Size);
+        Assert.Equal(Color.White.ToArgb(), dst.GetPixel(0, 0).ToArgb());
+        Assert.Equal(Color.Red.ToArgb(), dst.GetPixel(3, 3).ToArgb());
+        // Every pixel is opaque and a mix of red and white; (1, 1) lies on the edge, partly each.
+        for (int x = 0; x < 6; x++)
+            for (int y = 0; y < 6; y++)
+            {
+                Color c = dst.GetPixel(x, y);
+                Assert.Equal(new[] { 255, 255, c.G }, new int[] { c.A, c.R, c.B });
+            }
+        Assert.InRange(dst.GetPixel(1, 1).G, 1, 254);
+    }
+
+    [Fact]
+    public void DrawingAtAnOffsetPutsTheImageAtThoseCorners()
+    {
+        Bitmap src = Solid(2, 2, Color.Red);
+        Bitmap dst = new Bitmap(6, 6);
+        double[] xCorner = { 2, 4, 4, 2 };
+        double[] yCorner = { 1, 1, 3, 3 };
+        Assert.True(Transform.TransformImage(ref src, ref dst, ref xCorner, ref yCorner, null));
+        for (int x = 0; x < 6; x++)
+            for (int y = 0; y < 6; y++)
+                Assert.Equal(x >= 2 && x < 4 && y >= 1 && y < 3 ? Color.Red.ToArgb() : 0, dst.GetPixel(x, y).ToArgb());
+    }
+
+    [Fact]
     public void StretchingTwiceDoublesTheSizeAndKeepsTheColour()
     {
         Color colour = Color.FromArgb(255, 40, 120, 200);

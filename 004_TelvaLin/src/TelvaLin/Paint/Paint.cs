@@ -456,9 +456,9 @@ namespace TelvaLin.Paint
 						var loopTo3 = checked(Bottom - 1);
 						for (DstY = Top; DstY <= loopTo3; DstY = checked(DstY + 1))
 						{
-							if (DstX >= 0 & DstX < MaxX)
+							if (DstX - range1 >= 0 & DstX - range1 < MaxX)
 							{
-								if (DstY >= 0 & DstY < MaxY)
+								if (DstY - Range2 >= 0 & DstY - Range2 < MaxY)
 								{
 									I = 0L;
 									do
@@ -484,13 +484,13 @@ namespace TelvaLin.Paint
 									// nothing and leave A at zero for untouched pixels.
 									if (AreaOverlap > 0.000000001)
 									{
-										ref var withBlock = ref TempImage[DstX, DstY];
+										ref var withBlock = ref TempImage[DstX - range1, DstY - Range2];
 										withBlock.R = withBlock.R + AreaOverlap * (double)SrcPic.GetPixel(P, Q).R;
-										ref var withBlock1 = ref TempImage[DstX, DstY];
+										ref var withBlock1 = ref TempImage[DstX - range1, DstY - Range2];
 										withBlock1.G = withBlock1.G + AreaOverlap * (double)SrcPic.GetPixel(P, Q).G;
-										ref var withBlock2 = ref TempImage[DstX, DstY];
+										ref var withBlock2 = ref TempImage[DstX - range1, DstY - Range2];
 										withBlock2.B = withBlock2.B + AreaOverlap * (double)SrcPic.GetPixel(P, Q).B;
-										ref var withBlock3 = ref TempImage[DstX, DstY];
+										ref var withBlock3 = ref TempImage[DstX - range1, DstY - Range2];
 										// A sums coverage; when a destination pixel is fully
 										// covered by source pixels it reaches about 1.0, and R, G,
 										// B are later divided by it to get the weighted average
@@ -560,7 +560,11 @@ namespace TelvaLin.Paint
 						{
 							checked
 							{
-								DstPic.SetPixel(checked(range1 + P), checked(Range2 + Q), Color.FromArgb((int)Math.Round((TempImage[P, Q].A + checked(DstPic.GetPixel(range1 + P, Range2 + Q).A)) / 2.0 * 255.0), ByteRange(TempImage[P, Q].R + (1.0 - TempImage[P, Q].A) * (255.0 / checked(DstPic.GetPixel(range1 + P, Range2 + Q)).A) * checked(DstPic.GetPixel(range1 + P, Range2 + Q)).R), ByteRange(TempImage[P, Q].G + (1.0 - TempImage[P, Q].A) * (255.0 / checked(DstPic.GetPixel(range1 + P, Range2 + Q)).A) * checked(DstPic.GetPixel(range1 + P, Range2 + Q)).G), ByteRange(TempImage[P, Q].B + (1.0 - TempImage[P, Q].A) * (255.0 / checked(DstPic.GetPixel(range1 + P, Range2 + Q)).A) * checked(DstPic.GetPixel(range1 + P, Range2 + Q)).B)));
+								// The edge pixel goes over what DstPic holds: its alpha is scaled to 0..1 like the
+								// coverage A, so the result stays in range, and an opaque destination stays opaque.
+								Color Dst = DstPic.GetPixel(range1 + P, Range2 + Q);
+								double DstA = Dst.A / 255.0, OutA = TempImage[P, Q].A + (1.0 - TempImage[P, Q].A) * DstA;
+								DstPic.SetPixel(range1 + P, Range2 + Q, Color.FromArgb((int)Math.Round(255.0 * OutA), ByteRange((TempImage[P, Q].R + (1.0 - TempImage[P, Q].A) * DstA * Dst.R) / OutA), ByteRange((TempImage[P, Q].G + (1.0 - TempImage[P, Q].A) * DstA * Dst.G) / OutA), ByteRange((TempImage[P, Q].B + (1.0 - TempImage[P, Q].A) * DstA * Dst.B) / OutA)));
 							}
 						}
 					}
@@ -572,8 +576,8 @@ namespace TelvaLin.Paint
 
 		/// <summary>
 		/// Shifts the corners so the smallest x and y become 0, sizes a new bitmap to the ceiling
-		/// of the largest corner, and draws into it. The caller's corner arrays are changed in
-		/// place.
+		/// of the largest corner, fills it with BgColor and draws into it; null when the transform
+		/// fails or is cancelled. The caller's corner arrays are changed in place.
 		/// </summary>
 		public static Bitmap CreateTransform(ref Bitmap SrcPic, ref double[] xCorner, ref double[] yCorner, CallBack CallBackFunc, Color BgColor)
 		{
@@ -617,7 +621,11 @@ namespace TelvaLin.Paint
 			}
 			while (I <= 3L);
 			var DstPic = new Bitmap(DstWidth, DstHeight);
-			TransformImage(ref SrcPic, ref DstPic, ref xCorner, ref yCorner, CallBackFunc);
+			// What the image leaves uncovered keeps BgColor, and its edge pixels are blended onto it.
+			using (var g = Graphics.FromImage(DstPic))
+				g.Clear(BgColor);
+			if (!TransformImage(ref SrcPic, ref DstPic, ref xCorner, ref yCorner, CallBackFunc, false))
+				return null;
 			return DstPic;
 		}
 
