@@ -171,6 +171,24 @@ Public Class PropertyPanelTests
     End Sub
 
     <Fact>
+    Public Sub FontDropDownClosesOnEscapeOrAClickOutsideButNotWhenFocusMoves()
+        Using dropDown As ToolStripDropDown = Activator.CreateInstance(GetType(ucFonts).Assembly.GetType("FontPicker.FontDropDown"), True)
+            dropDown.Items.Add("Tahoma")
+            Dim cancels As New List(Of Boolean)
+            AddHandler dropDown.Closing, Sub(s, e) cancels.Add(e.Cancel)
+            dropDown.Show(0, 0)
+            dropDown.Close(ToolStripDropDownCloseReason.AppFocusChange)
+            Assert.True(dropDown.Visible)
+            dropDown.Close(ToolStripDropDownCloseReason.Keyboard)
+            Assert.False(dropDown.Visible)
+            dropDown.Show(0, 0)
+            dropDown.Close(ToolStripDropDownCloseReason.AppClicked)
+            Assert.False(dropDown.Visible)
+            Assert.Equal({True, False, False}, cancels)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ObjectsListsTheSvgFilesOfTheChosenFolderAndRaisesTheClickedPath()
         PaintDataFolder.Use()
         Dim name = "Shapes " & Guid.NewGuid().ToString("N")

@@ -58,12 +58,16 @@ Friend Class FontDropDown
     End Sub
 
     Protected Overrides Sub OnClosing(e As ToolStripDropDownClosingEventArgs)
-        ' AllowClose is never set to true here, so every close request is cancelled. Only then is
-        ' the base called, so Closing handlers see the cancel.
+        ' A close that the user asks for (Escape, a click outside) or that the code calls goes
+        ' through; any other, such as focus moving into the hosted control, is cancelled. The base
+        ' runs either way, so Closing handlers see the outcome.
+        AllowClose = e.CloseReason = ToolStripDropDownCloseReason.Keyboard OrElse
+                     e.CloseReason = ToolStripDropDownCloseReason.AppClicked OrElse
+                     e.CloseReason = ToolStripDropDownCloseReason.CloseCalled
         If Not AllowClose Then
             e.Cancel = True
-            MyBase.OnClosing(e)
         End If
+        MyBase.OnClosing(e)
     End Sub
 
 End Class
