@@ -236,6 +236,13 @@ Public Class PropertyPanelTests
                                 Function(p) p.G > 200 AndAlso p.R < 60 AndAlso p.B < 60)
             End Using
         Next
+        ' A hidden border leaves no blue anywhere.
+        Using bmp As New Bitmap(100, 80), g = Graphics.FromImage(bmp)
+            g.Clear(Color.White)
+            Dim balloon As New SpeechBalloon With {.Bounds = New Rectangle(10, 10, 80, 60), .FillColor = Color.Red, .BorderColor = Color.Blue, .BorderWidth = 3, .BorderVisible = False, .Text = ""}
+            balloon.Draw(g)
+            Assert.Equal(0, Enumerable.Range(0, 100).SelectMany(Function(x) Enumerable.Range(0, 80).Select(Function(y) bmp.GetPixel(x, y))).Count(Function(p) p.B > p.R))
+        End Using
     End Sub
 
 End Class

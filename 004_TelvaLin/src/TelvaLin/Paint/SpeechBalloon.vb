@@ -373,10 +373,12 @@ Public Class SpeechBalloon
         End Using
 
         ' The pen is centred on the path, so half its width falls outside Bounds. The width is
-        ' never set in New, so it starts at 0.
-        Using pen As New Pen(borderColor, borderWidth)
-            g.DrawPath(pen, Path)
-        End Using
+        ' never set in New, so it starts at 0. A hidden border is not drawn at all.
+        If _borderVisible Then
+            Using pen As New Pen(borderColor, borderWidth)
+                g.DrawPath(pen, Path)
+            End Using
+        End If
 
         Using brush As New SolidBrush(textColor)
             ' The text is laid out inside Bounds and wraps at its width. It is not inset from the
