@@ -34,16 +34,17 @@ Public Class PropertyPanelTests
 
     <Fact>
     Public Sub FiltersShowsObjWritesMovesAndClampedTypedValuesBack()
-        Dim obj As New Annotater With {.Radius = 7, .StrokeWidth = 3, .Opacity = 0.29}
+        Dim obj As New Annotater With {.Radius = 50, .StrokeWidth = 3, .Opacity = 0.29}
         Dim panel As New ucBorder With {.Obj = obj}
         Dim events As New List(Of String)
         AddHandler panel.BorderDetailsChanged, Sub(s, st) events.Add(s & "," & st)
         panel.SetProperties()
         Dim txtRadius = Part(Of TextBox)(panel, "txtRadius"), txtSize = Part(Of TextBox)(panel, "txtSize"), txtOpacity = Part(Of TextBox)(panel, "txtOpacity")
-        Assert.Equal({"7", "3", "29"}, {txtRadius.Text, txtSize.Text, txtOpacity.Text})
-        Assert.Equal(29, Part(Of gTrackBar)(panel, "tbOpacity").Value)
+        ' A radius past the slider's end stays Obj's own and shows in its box.
+        Assert.Equal({"50", "3", "29"}, {txtRadius.Text, txtSize.Text, txtOpacity.Text})
+        Assert.Equal({20, 29}, {Part(Of gTrackBar)(panel, "tbRadius").Value, Part(Of gTrackBar)(panel, "tbOpacity").Value})
         Assert.Empty(events)
-        Assert.Equal(0.29, obj.Opacity)
+        Assert.Equal({0.29, 50}, {obj.Opacity, obj.Radius})
 
         ' A value set in code stays quiet; the user's press goes to Obj.
         Dim tbSize = Part(Of gTrackBar)(panel, "tbSize")
@@ -68,6 +69,8 @@ Public Class PropertyPanelTests
         Dim changes = 0, closes = 0
         AddHandler panel.BorderDetailsChanged, Sub(s, st) changes += 1
         AddHandler panel.CloseMe, Sub() closes += 1
+        ' With no Obj yet, showing the values changes nothing.
+        panel.SetProperties()
         panel.ChangeState()
         Assert.Equal(New Size(305, 50), panel.Size)
         panel.ChangeState()

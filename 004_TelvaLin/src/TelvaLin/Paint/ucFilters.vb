@@ -72,8 +72,10 @@ Public Class ucFilters
         ' as 45.
         If Me.m_Obj IsNot Nothing Then tbOpacity.Value = Me.m_Obj.Opacity * 100
 
-        Me.txtRadius.Text = Me.tbRadius.Value
-        Me.txtSize.Text = Me.tbSize.Value
+        ' The boxes show Obj's own radius and size, which may lie past the sliders' ends; the
+        ' sliders then stop at their ends and Obj keeps its values.
+        Me.txtRadius.Text = If(Me.m_Obj Is Nothing, Me.tbRadius.Value, Me.m_Obj.Radius)
+        Me.txtSize.Text = If(Me.m_Obj Is Nothing, Me.tbSize.Value, Me.m_Obj.StrokeWidth)
         Me.txtOpacity.Text = Me.tbOpacity.Value
 
 
