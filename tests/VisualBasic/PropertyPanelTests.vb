@@ -155,6 +155,8 @@ Public Class PropertyPanelTests
     Public Sub ColorPickerShowsThePickAndTheTransparentBranch()
         Dim obj As New Annotater With {.aColor = Color.Red}
         Dim picker As New ucColorPicker With {.aObject = obj}
+        ' The eyedrop picker that the swatch opens is one of the picker's own controls.
+        Assert.Same(picker, Part(Of EyedropColorPicker)(picker, "ecpColor").Parent)
         Dim sender As Object = Nothing, picked As ColorEventArgs = Nothing
         AddHandler picker.ColorChanged, Sub(s, e)
                                             sender = s
