@@ -563,8 +563,8 @@ namespace TelvaLin.Paint
 								// The edge pixel goes over what DstPic holds: its alpha is scaled to 0..1 like the
 								// coverage A, so the result stays in range, and an opaque destination stays opaque.
 								Color Dst = DstPic.GetPixel(range1 + P, Range2 + Q);
-								double DstA = Dst.A / 255.0, OutA = TempImage[P, Q].A + (1.0 - TempImage[P, Q].A) * DstA;
-								DstPic.SetPixel(range1 + P, Range2 + Q, Color.FromArgb((int)Math.Round(255.0 * OutA), ByteRange((TempImage[P, Q].R + (1.0 - TempImage[P, Q].A) * DstA * Dst.R) / OutA), ByteRange((TempImage[P, Q].G + (1.0 - TempImage[P, Q].A) * DstA * Dst.G) / OutA), ByteRange((TempImage[P, Q].B + (1.0 - TempImage[P, Q].A) * DstA * Dst.B) / OutA)));
+								double Under = (1.0 - TempImage[P, Q].A) * (Dst.A / 255.0), OutA = TempImage[P, Q].A + Under;
+								DstPic.SetPixel(range1 + P, Range2 + Q, Color.FromArgb((int)Math.Round(255.0 * OutA), ByteRange((TempImage[P, Q].R + Under * Dst.R) / OutA), ByteRange((TempImage[P, Q].G + Under * Dst.G) / OutA), ByteRange((TempImage[P, Q].B + Under * Dst.B) / OutA)));
 							}
 						}
 					}
