@@ -55,8 +55,7 @@ namespace TelvaLin.Paint
 		{
 			double TempValue = default;
 			int I;
-			var loopTo = checked(PolyOverlapSize - 2);
-			for (I = 1; I <= loopTo; I = (I + 1))
+			for (I = 1; I <= PolyOverlapSize - 2; I = (I + 1))
 				TempValue += checked(PolyOverlap[I].X * PolyOverlap[I + 1].Y - PolyOverlap[I + 1].X * PolyOverlap[I].Y);
 			return Math.Abs(TempValue) / 2.0;
 		}
@@ -69,24 +68,20 @@ namespace TelvaLin.Paint
 		private static void SortPoints()
 		{
 			int I;
-			int Start, Stop, Step;
+			int Start;
 			Pnt TempPnt;
 
-			int loopTo = checked(PolyOverlapSize - 1);
-			for (I = 1; I <= loopTo; I = (I + 1))
+			for (I = 1; I <= PolyOverlapSize - 1; I = (I + 1))
 			{
-				ref var withBlock = ref PolyOverlap[I];
-				withBlock.X = withBlock.X - PolyOverlap[0].X;
-				withBlock = ref PolyOverlap[I];
-				withBlock.Y = withBlock.Y - PolyOverlap[0].Y;
+				PolyOverlap[I].X = PolyOverlap[I].X - PolyOverlap[0].X;
+				PolyOverlap[I].Y = PolyOverlap[I].Y - PolyOverlap[0].Y;
 			}
 
 			// With three or fewer points any order gives the same triangle area, so sorting is
 			// skipped; the shift above is still needed by Area.
 			if (PolyOverlapSize <= 3)
 				return;
-			int maxPredicateValue = checked(PolyOverlapSize - 1);
-			for (I = 2; I <= maxPredicateValue; I = (I + 1))
+			for (I = 2; I <= PolyOverlapSize - 1; I = (I + 1))
 			{
 				int K = I;
 				while (checked(PolyOverlap[K - 1].X * PolyOverlap[I].Y - PolyOverlap[K - 1].Y * PolyOverlap[I].X) < 0.0)
@@ -99,7 +94,7 @@ namespace TelvaLin.Paint
 				if (I != K)
 				{
 					TempPnt = PolyOverlap[I];
-					for (Start = I, Stop = checked(K + 1), Step = -1; Step < 0 ? Start >= Stop : Start <= Stop; Start = checked(Start + Step))
+					for (Start = I; Start >= K + 1; Start = checked(Start - 1))
 						PolyOverlap[Start] = PolyOverlap[checked(Start - 1)];
 					PolyOverlap[K] = TempPnt;
 				}
@@ -113,30 +108,28 @@ namespace TelvaLin.Paint
 		/// </summary>
 		private static bool PtInConvexQuad(ref Pnt Pt)
 		{
-			bool argresult = false;
-
 			int Sign = default, J;
-			int loopTo = 0;
+			int I = 0;
 			do
 			{
-				J = DJ[loopTo];
-				double E = (PolyOffSetPixel[loopTo].X - Pt.X) * (PolyOffSetPixel[J].Y - Pt.Y) - (PolyOffSetPixel[J].X - Pt.X) * (PolyOffSetPixel[loopTo].Y - Pt.Y);
+				J = DJ[I];
+				double E = (PolyOffSetPixel[I].X - Pt.X) * (PolyOffSetPixel[J].Y - Pt.Y) - (PolyOffSetPixel[J].X - Pt.X) * (PolyOffSetPixel[I].Y - Pt.Y);
 				if (E > 0.0)
 				{
 					if (Sign == -1)
-						return argresult;
+						return false;
 					Sign = 1;
 				}
 				else if (E < 0.0)
 				{
 					if (Sign == 1)
-						return argresult;
+						return false;
 					Sign = -1;
 				}
 
-				loopTo = checked(loopTo + 1);
+				I = checked(I + 1);
 			}
-			while (loopTo <= 3);
+			while (I <= 3);
 			return true;
 		}
 
@@ -155,9 +148,8 @@ namespace TelvaLin.Paint
 			{
 				if (PolyOffSetPixel[I].X >= 0.0 & PolyOffSetPixel[I].X <= 1.0 & PolyOffSetPixel[I].Y >= 0.0 & PolyOffSetPixel[I].Y <= 1.0)
 				{
-					ref var withBlock = ref PolyOverlap[PolyOverlapSize];
-					withBlock.X = PolyOffSetPixel[I].X;
-					withBlock.Y = PolyOffSetPixel[I].Y;
+					PolyOverlap[PolyOverlapSize].X = PolyOffSetPixel[I].X;
+					PolyOverlap[PolyOverlapSize].Y = PolyOffSetPixel[I].Y;
 					PolyOverlapSize = checked(PolyOverlapSize + 1);
 				}
 
@@ -180,9 +172,8 @@ namespace TelvaLin.Paint
 					T = PolyOffSetPixel[I].Y + -PolyOffSetPixel[I].X * (PolyOffSetPixel[I].Y - PolyOffSetPixel[J].Y) / (PolyOffSetPixel[I].X - PolyOffSetPixel[J].X);
 					if (T >= 0.0 & T <= 1.0)
 					{
-						ref var withBlock1 = ref PolyOverlap[PolyOverlapSize];
-						withBlock1.X = 0.0;
-						withBlock1.Y = T;
+						PolyOverlap[PolyOverlapSize].X = 0.0;
+						PolyOverlap[PolyOverlapSize].Y = T;
 						PolyOverlapSize = checked(PolyOverlapSize + 1);
 					}
 				}
@@ -192,9 +183,8 @@ namespace TelvaLin.Paint
 					T = PolyOffSetPixel[I].Y + (1.0 - PolyOffSetPixel[I].X) * (PolyOffSetPixel[I].Y - PolyOffSetPixel[J].Y) / (PolyOffSetPixel[I].X - PolyOffSetPixel[J].X);
 					if (T >= 0.0 & T <= 1.0)
 					{
-						ref var withBlock2 = ref PolyOverlap[PolyOverlapSize];
-						withBlock2.X = 1.0;
-						withBlock2.Y = T;
+						PolyOverlap[PolyOverlapSize].X = 1.0;
+						PolyOverlap[PolyOverlapSize].Y = T;
 						PolyOverlapSize = checked(PolyOverlapSize + 1);
 					}
 				}
@@ -204,9 +194,8 @@ namespace TelvaLin.Paint
 					T = PolyOffSetPixel[I].X + -PolyOffSetPixel[I].Y * (PolyOffSetPixel[I].X - PolyOffSetPixel[J].X) / (PolyOffSetPixel[I].Y - PolyOffSetPixel[J].Y);
 					if (T >= 0.0 & T <= 1.0)
 					{
-						ref var withBlock3 = ref PolyOverlap[PolyOverlapSize];
-						withBlock3.X = T;
-						withBlock3.Y = 0.0;
+						PolyOverlap[PolyOverlapSize].X = T;
+						PolyOverlap[PolyOverlapSize].Y = 0.0;
 						PolyOverlapSize = checked(PolyOverlapSize + 1);
 					}
 				}
@@ -216,9 +205,8 @@ namespace TelvaLin.Paint
 					T = PolyOffSetPixel[I].X + (1.0 - PolyOffSetPixel[I].Y) * (PolyOffSetPixel[I].X - PolyOffSetPixel[J].X) / (PolyOffSetPixel[I].Y - PolyOffSetPixel[J].Y);
 					if (T >= 0.0 & T <= 1.0)
 					{
-						ref var withBlock4 = ref PolyOverlap[PolyOverlapSize];
-						withBlock4.X = T;
-						withBlock4.Y = 1.0;
+						PolyOverlap[PolyOverlapSize].X = T;
+						PolyOverlap[PolyOverlapSize].Y = 1.0;
 						PolyOverlapSize = checked(PolyOverlapSize + 1);
 					}
 				}
@@ -271,8 +259,7 @@ namespace TelvaLin.Paint
 			while (I <= 3L);
 			int SW = SrcPic.Width, SH = SrcPic.Height;
 			int Row;
-			var loopTo = SW;
-			for (Row = 0; Row <= loopTo; Row = checked(Row + 1))
+			for (Row = 0; Row <= SW; Row = checked(Row + 1))
 			{
 				double AL1 = Row / (double)SW * A[0];
 				double xT1 = xCorner[0] + AL1 * p[0];
@@ -286,8 +273,7 @@ namespace TelvaLin.Paint
 				double b1 = xT1 - xT2;
 				double c1 = a1 * xT1 + b1 * yT1;
 				int Col;
-				var loopTo1 = SH;
-				for (Col = 0; Col <= loopTo1; Col = checked(Col + 1))
+				for (Col = 0; Col <= SH; Col = checked(Col + 1))
 				{
 					double AL3 = (1.0 - Col / (double)SH) * A[3];
 					double xT3 = xCorner[3] + AL3 * p[3];
@@ -364,13 +350,13 @@ namespace TelvaLin.Paint
 			// 5) Calculate overlap and accumulate colors for each pixel
 			// 6) Create Destination image with caclulated accumulated pixels in #5
 
-			if (Information.UBound((Array)xCorner, 1) != 3 | Information.UBound((Array)yCorner, 1) != 3)
+			if (Information.UBound(xCorner, 1) != 3 | Information.UBound(yCorner, 1) != 3)
 				return false;
 			PolyOverlap = new Pnt[16];
 			PolyPixel = new Pnt[4];
 			PolyOffSetPixel = new Pnt[4];
 			// One extra row and column because the grid holds pixel corners, not pixel centres.
-			PixelGrid = new Pnt[checked((SrcPic.Width + 1) * (SrcPic.Height + 1) - 1 + 1)];
+			PixelGrid = new Pnt[checked((SrcPic.Width + 1) * (SrcPic.Height + 1))];
 			// Initialize Variables
 			Corners[0].X = 0.0;
 			Corners[0].Y = 0.0;
@@ -416,14 +402,12 @@ namespace TelvaLin.Paint
 			while (I <= 3L);
 			// TempImage spans the quad's integer bounding box with origin (range1, Range2); e.g.
 			// corners x from -0.5 to 9.2 give range1 = -1 and MaxX = 11.
-			var TempImage = new DblRGBQuad[MaxX - 1 + 1, MaxY - 1 + 1];
-			var loopTo = checked(SrcPic.Width - 1);
+			var TempImage = new DblRGBQuad[MaxX, MaxY];
 			int Left, Right, Top, Bottom, DstX;
-			for (var P = 0; P <= loopTo; P = checked(P + 1))
+			for (var P = 0; P <= SrcPic.Width - 1; P = checked(P + 1))
 			{
-				var loopTo1 = checked(SrcPic.Height - 1);
 				int Q;
-				for (Q = 0; Q <= loopTo1; Q = checked(Q + 1))
+				for (Q = 0; Q <= SrcPic.Height - 1; Q = checked(Q + 1))
 				{
 					PolyPixel[0] = PixelGrid[checked(P + Q * checked(SrcPic.Width + 1))];
 					PolyPixel[1] = PixelGrid[checked(P + 1 + Q * checked(SrcPic.Width + 1))];
@@ -448,13 +432,11 @@ namespace TelvaLin.Paint
 					}
 					while (I <= 3L);
 					int DstY;
-					var loopTo2 = checked(Right - 1);
 					// Visits every destination pixel touched by the bounding box of this source
 					// pixel's mapped quad.
-					for (DstX = Left; DstX <= loopTo2; DstX = checked(DstX + 1))
+					for (DstX = Left; DstX <= Right - 1; DstX = checked(DstX + 1))
 					{
-						var loopTo3 = checked(Bottom - 1);
-						for (DstY = Top; DstY <= loopTo3; DstY = checked(DstY + 1))
+						for (DstY = Top; DstY <= Bottom - 1; DstY = checked(DstY + 1))
 						{
 							if (DstX - range1 >= 0 & DstX - range1 < MaxX)
 							{
@@ -484,18 +466,14 @@ namespace TelvaLin.Paint
 									// nothing and leave A at zero for untouched pixels.
 									if (AreaOverlap > 0.000000001)
 									{
-										ref var withBlock = ref TempImage[DstX - range1, DstY - Range2];
-										withBlock.R = withBlock.R + AreaOverlap * (double)SrcPic.GetPixel(P, Q).R;
-										ref var withBlock1 = ref TempImage[DstX - range1, DstY - Range2];
-										withBlock1.G = withBlock1.G + AreaOverlap * (double)SrcPic.GetPixel(P, Q).G;
-										ref var withBlock2 = ref TempImage[DstX - range1, DstY - Range2];
-										withBlock2.B = withBlock2.B + AreaOverlap * (double)SrcPic.GetPixel(P, Q).B;
-										ref var withBlock3 = ref TempImage[DstX - range1, DstY - Range2];
+										TempImage[DstX - range1, DstY - Range2].R += AreaOverlap * SrcPic.GetPixel(P, Q).R;
+										TempImage[DstX - range1, DstY - Range2].G += AreaOverlap * SrcPic.GetPixel(P, Q).G;
+										TempImage[DstX - range1, DstY - Range2].B += AreaOverlap * SrcPic.GetPixel(P, Q).B;
 										// A sums coverage; when a destination pixel is fully
 										// covered by source pixels it reaches about 1.0, and R, G,
 										// B are later divided by it to get the weighted average
 										// colour.
-										withBlock3.A = withBlock3.A + AreaOverlap;
+										TempImage[DstX - range1, DstY - Range2].A += AreaOverlap;
 									}
 								}
 							}
@@ -512,8 +490,7 @@ namespace TelvaLin.Paint
 				}
 			}
 
-			var loopTo4 = checked(MaxX - 1);
-			for (var P = 0; P <= loopTo4; P = checked(P + 1))
+			for (var P = 0; P <= MaxX - 1; P = checked(P + 1))
 			{
 				// Jumps past columns that fall left of the bitmap instead of testing each one.
 				if (checked(range1 + P) < 0)
@@ -525,9 +502,8 @@ namespace TelvaLin.Paint
 
 				if (checked(range1 + P) >= DstPic.Width)
 					break;
-				var loopTo5 = checked(MaxY - 1);
 				int Q;
-				for (Q = 0; Q <= loopTo5; Q = checked(Q + 1))
+				for (Q = 0; Q <= MaxY - 1; Q = checked(Q + 1))
 				{
 					if (checked(Range2 + Q) < 0)
 					{
@@ -581,7 +557,7 @@ namespace TelvaLin.Paint
 		/// </summary>
 		public static Bitmap CreateTransform(ref Bitmap SrcPic, ref double[] xCorner, ref double[] yCorner, CallBack CallBackFunc, Color BgColor)
 		{
-			if (Information.UBound((Array)xCorner, 1) != 3 | Information.UBound((Array)yCorner, 1) != 3)
+			if (Information.UBound(xCorner, 1) != 3 | Information.UBound(yCorner, 1) != 3)
 				return null;
 
 			// Find dimensions of destination image
