@@ -377,15 +377,15 @@ namespace TelvaLin.Paint
 				return false;
 
 			// Create Dblrgbquad Image Array
-			int range1 = checked((int)Math.Floor(xCorner[0]));
-			int Range2 = checked((int)Math.Floor(yCorner[0]));
+			int OriginX = checked((int)Math.Floor(xCorner[0]));
+			int OriginY = checked((int)Math.Floor(yCorner[0]));
 			int MaxX = 0, MaxY = 0;
 			long I = 1L;
 			do
 			{
-				if (Math.Floor(xCorner[checked((int)I)]) < range1) range1 = checked((int)Math.Floor(xCorner[(int)I]));
+				if (Math.Floor(xCorner[checked((int)I)]) < OriginX) OriginX = checked((int)Math.Floor(xCorner[(int)I]));
 
-				if (Math.Floor(yCorner[checked((int)I)]) < Range2) Range2 = checked((int)Math.Floor(yCorner[(int)I]));
+				if (Math.Floor(yCorner[checked((int)I)]) < OriginY) OriginY = checked((int)Math.Floor(yCorner[(int)I]));
 
 				I = checked(I + 1L);
 			}
@@ -393,15 +393,15 @@ namespace TelvaLin.Paint
 			I = 0L;
 			do
 			{
-				if (Math.Ceiling(xCorner[checked((int)I)] - range1) > MaxX) MaxX = checked((int)Math.Ceiling(xCorner[(int)I] - range1));
+				if (Math.Ceiling(xCorner[checked((int)I)] - OriginX) > MaxX) MaxX = checked((int)Math.Ceiling(xCorner[(int)I] - OriginX));
 
-				if (Math.Ceiling(yCorner[checked((int)I)] - Range2) > MaxY) MaxY = checked((int)Math.Ceiling(yCorner[(int)I] - Range2));
+				if (Math.Ceiling(yCorner[checked((int)I)] - OriginY) > MaxY) MaxY = checked((int)Math.Ceiling(yCorner[(int)I] - OriginY));
 
 				I = checked(I + 1L);
 			}
 			while (I <= 3L);
-			// TempImage spans the quad's integer bounding box with origin (range1, Range2); e.g.
-			// corners x from -0.5 to 9.2 give range1 = -1 and MaxX = 11.
+			// TempImage spans the quad's integer bounding box with origin (OriginX, OriginY); e.g.
+			// corners x from -0.5 to 9.2 give OriginX = -1 and MaxX = 11.
 			var TempImage = new DblRGBQuad[MaxX, MaxY];
 			int Left, Right, Top, Bottom, DstX;
 			for (var P = 0; P <= SrcPic.Width - 1; P = checked(P + 1))
@@ -438,9 +438,9 @@ namespace TelvaLin.Paint
 					{
 						for (DstY = Top; DstY <= Bottom - 1; DstY = checked(DstY + 1))
 						{
-							if (DstX - range1 >= 0 & DstX - range1 < MaxX)
+							if (DstX - OriginX >= 0 & DstX - OriginX < MaxX)
 							{
-								if (DstY - Range2 >= 0 & DstY - Range2 < MaxY)
+								if (DstY - OriginY >= 0 & DstY - OriginY < MaxY)
 								{
 									I = 0L;
 									do
@@ -466,14 +466,14 @@ namespace TelvaLin.Paint
 									// nothing and leave A at zero for untouched pixels.
 									if (AreaOverlap > 0.000000001)
 									{
-										TempImage[DstX - range1, DstY - Range2].R += AreaOverlap * SrcPic.GetPixel(P, Q).R;
-										TempImage[DstX - range1, DstY - Range2].G += AreaOverlap * SrcPic.GetPixel(P, Q).G;
-										TempImage[DstX - range1, DstY - Range2].B += AreaOverlap * SrcPic.GetPixel(P, Q).B;
+										TempImage[DstX - OriginX, DstY - OriginY].R += AreaOverlap * SrcPic.GetPixel(P, Q).R;
+										TempImage[DstX - OriginX, DstY - OriginY].G += AreaOverlap * SrcPic.GetPixel(P, Q).G;
+										TempImage[DstX - OriginX, DstY - OriginY].B += AreaOverlap * SrcPic.GetPixel(P, Q).B;
 										// A sums coverage; when a destination pixel is fully
 										// covered by source pixels it reaches about 1.0, and R, G,
 										// B are later divided by it to get the weighted average
 										// colour.
-										TempImage[DstX - range1, DstY - Range2].A += AreaOverlap;
+										TempImage[DstX - OriginX, DstY - OriginY].A += AreaOverlap;
 									}
 								}
 							}
@@ -493,26 +493,26 @@ namespace TelvaLin.Paint
 			for (var P = 0; P <= MaxX - 1; P = checked(P + 1))
 			{
 				// Jumps past columns that fall left of the bitmap instead of testing each one.
-				if (checked(range1 + P) < 0)
+				if (checked(OriginX + P) < 0)
 				{
-					P = checked(0 - range1);
+					P = checked(0 - OriginX);
 					if (P >= MaxX)
 						break;
 				}
 
-				if (checked(range1 + P) >= DstPic.Width)
+				if (checked(OriginX + P) >= DstPic.Width)
 					break;
 				int Q;
 				for (Q = 0; Q <= MaxY - 1; Q = checked(Q + 1))
 				{
-					if (checked(Range2 + Q) < 0)
+					if (checked(OriginY + Q) < 0)
 					{
-						Q = checked(0 - Range2);
+						Q = checked(0 - OriginY);
 						if (Q >= MaxY)
 							break;
 					}
 
-					if (checked(Range2 + Q) >= DstPic.Height)
+					if (checked(OriginY + Q) >= DstPic.Height)
 						break;
 					// Fully covered pixels are drawn opaque; partial edge pixels keep coverage as
 					// alpha when SetAlpha is set.
@@ -520,7 +520,7 @@ namespace TelvaLin.Paint
 					{
 						checked
 						{
-							DstPic.SetPixel(range1 + P, Range2 + Q, Color.FromArgb(255, ByteRange(TempImage[P, Q].R / TempImage[P, Q].A), ByteRange(TempImage[P, Q].G / TempImage[P, Q].A), ByteRange(TempImage[P, Q].B / TempImage[P, Q].A)));
+							DstPic.SetPixel(OriginX + P, OriginY + Q, Color.FromArgb(255, ByteRange(TempImage[P, Q].R / TempImage[P, Q].A), ByteRange(TempImage[P, Q].G / TempImage[P, Q].A), ByteRange(TempImage[P, Q].B / TempImage[P, Q].A)));
 						}
 					}
 					else if (TempImage[P, Q].A > 0.0)
@@ -529,7 +529,7 @@ namespace TelvaLin.Paint
 						{
 							checked
 							{
-								DstPic.SetPixel(range1 + P, Range2 + Q, Color.FromArgb((int)Math.Round(255.0 * TempImage[P, Q].A), ByteRange(TempImage[P, Q].R / TempImage[P, Q].A), ByteRange(TempImage[P, Q].G / TempImage[P, Q].A), ByteRange(TempImage[P, Q].B / TempImage[P, Q].A)));
+								DstPic.SetPixel(OriginX + P, OriginY + Q, Color.FromArgb((int)Math.Round(255.0 * TempImage[P, Q].A), ByteRange(TempImage[P, Q].R / TempImage[P, Q].A), ByteRange(TempImage[P, Q].G / TempImage[P, Q].A), ByteRange(TempImage[P, Q].B / TempImage[P, Q].A)));
 							}
 						}
 						else
@@ -538,9 +538,9 @@ namespace TelvaLin.Paint
 							{
 								// The edge pixel goes over what DstPic holds: its alpha is scaled to 0..1 like the
 								// coverage A, so the result stays in range, and an opaque destination stays opaque.
-								Color Dst = DstPic.GetPixel(range1 + P, Range2 + Q);
+								Color Dst = DstPic.GetPixel(OriginX + P, OriginY + Q);
 								double Under = (1.0 - TempImage[P, Q].A) * (Dst.A / 255.0), OutA = TempImage[P, Q].A + Under;
-								DstPic.SetPixel(range1 + P, Range2 + Q, Color.FromArgb((int)Math.Round(255.0 * OutA), ByteRange((TempImage[P, Q].R + Under * Dst.R) / OutA), ByteRange((TempImage[P, Q].G + Under * Dst.G) / OutA), ByteRange((TempImage[P, Q].B + Under * Dst.B) / OutA)));
+								DstPic.SetPixel(OriginX + P, OriginY + Q, Color.FromArgb((int)Math.Round(255.0 * OutA), ByteRange((TempImage[P, Q].R + Under * Dst.R) / OutA), ByteRange((TempImage[P, Q].G + Under * Dst.G) / OutA), ByteRange((TempImage[P, Q].B + Under * Dst.B) / OutA)));
 							}
 						}
 					}
