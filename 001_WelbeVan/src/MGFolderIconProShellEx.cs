@@ -85,8 +85,7 @@ namespace WelbeVan
             catch (Exception ex)
             {
                 ProjectData.SetProjectError(ex);
-                var ex1 = ex;
-                MessageBox.Show("Unable to change the icon" + "\r\n" + ex1.Message);
+                MessageBox.Show("Unable to change the icon" + "\r\n" + ex.Message);
                 ProjectData.ClearProjectError();
             }
         }
@@ -152,9 +151,8 @@ namespace WelbeVan
                 catch (Exception ex)
                 {
                     ProjectData.SetProjectError(ex);
-                    var ex1 = ex;
                     MessageBox.Show(Conversions.ToString(136) + "\r\n" +
-                                    ex1.Message);
+                                    ex.Message);
                     ProjectData.ClearProjectError();
                 }
 
@@ -168,8 +166,7 @@ namespace WelbeVan
             catch (Exception ex)
             {
                 ProjectData.SetProjectError(ex);
-                var ex1 = ex;
-                MessageBox.Show(Conversions.ToString(45) + "\r\n" + ex1.Message);
+                MessageBox.Show(Conversions.ToString(45) + "\r\n" + ex.Message);
                 ProjectData.ClearProjectError();
             }
             // Reached only when menu building throws; the caller then receives null.
@@ -198,8 +195,7 @@ namespace WelbeVan
             catch (Exception ex)
             {
                 ProjectData.SetProjectError(ex);
-                var ex1 = ex;
-                MessageBox.Show((string)ex1.Message, "Unable to change the Icon");
+                MessageBox.Show(ex.Message, "Unable to change the Icon");
                 ProjectData.ClearProjectError();
             }
 

@@ -91,7 +91,6 @@ namespace FENTEDOR.FolderIcon
                 // Errors are swallowed here; the menu keeps whatever state it had before the
                 // failure.
                 ProjectData.SetProjectError(ex);
-                Exception ex2 = ex;
                 ProjectData.ClearProjectError();
             }
         }
@@ -137,7 +136,6 @@ namespace FENTEDOR.FolderIcon
             catch (Exception ex)
             {
                 ProjectData.SetProjectError(ex);
-                Exception ex2 = ex;
                 // Returning null on failure means no menu strip is supplied.
                 result = null;
                 ProjectData.ClearProjectError();
@@ -176,7 +174,6 @@ namespace FENTEDOR.FolderIcon
             catch (Exception ex)
             {
                 ProjectData.SetProjectError(ex);
-                Exception ex2 = ex;
                 ProjectData.ClearProjectError();
             }
         }
@@ -200,8 +197,7 @@ namespace FENTEDOR.FolderIcon
             catch (Exception ex)
             {
                 ProjectData.SetProjectError(ex);
-                Exception ex2 = ex;
-                Debug.WriteLine(ex2.Message);
+                Debug.WriteLine(ex.Message);
                 ProjectData.ClearProjectError();
             }
         }
