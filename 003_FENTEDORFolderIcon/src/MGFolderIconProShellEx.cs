@@ -105,8 +105,8 @@ namespace FENTEDOR.FolderIcon
             // Arithmetic in this block throws on overflow instead of wrapping.
             checked
             {
-                int num = SelectedItemPaths.Count<string>() - 1;
-                for (int i = 0; i <= num; i++)
+                int lastIndex = SelectedItemPaths.Count<string>() - 1;
+                for (int i = 0; i <= lastIndex; i++)
                 {
                     // Duplicate paths are skipped, so each folder appears once in the temporary
                     // file.
@@ -147,14 +147,14 @@ namespace FENTEDOR.FolderIcon
         {
             try
             {
-                string text = My.MyProject.Computer.FileSystem.SpecialDirectories.Temp;
+                string tempFolder = My.MyProject.Computer.FileSystem.SpecialDirectories.Temp;
                 // A random file name gives each click its own hand-off file in the temp folder.
-                string path = Path.Combine(text, Path.GetRandomFileName());
+                string path = Path.Combine(tempFolder, Path.GetRandomFileName());
                 // The first line is "X;Y" and each later line is one folder path. For example, a
                 // cursor at (120, 340) with folders C:\A and C:\B gives "120;340\r\nC:\A\r\nC:\B".
                 string contents = Conversions.ToString(MousePos.X) + ";" + Conversions.ToString(MousePos.Y) + "\r\n" + String.Join("\r\n", _List.ToArray());
-                if (My.MyProject.Computer.FileSystem.DirectoryExists(text))
-                    My.MyProject.Computer.FileSystem.DirectoryExists(text);
+                if (My.MyProject.Computer.FileSystem.DirectoryExists(tempFolder))
+                    My.MyProject.Computer.FileSystem.DirectoryExists(tempFolder);
                 if (My.MyProject.Computer.FileSystem.FileExists(path))
                     My.MyProject.Computer.FileSystem.DeleteFile(path);
                 Microsoft.VisualBasic.FileIO.FileSystem.WriteAllText(path, contents, false);
