@@ -215,7 +215,7 @@ Public Module Codes
     Public Sub RefreshWindows()
         ' SHCNE_ASSOCCHANGED makes the shell drop cached icons and redraw them.
         ExplorerTools.SHChangeNotify(ExplorerTools.HChangeNotifyEventID.SHCNE_ASSOCCHANGED, ExplorerTools.HChangeNotifyFlags.SHCNF_IDLIST, IntPtr.Zero, IntPtr.Zero)
-        ExplorerTools.SHChangeNotify(ExplorerTools.HChangeNotifyEventID.SHCNE_ASSOCCHANGED, ExplorerTools.HChangeNotifyFlags.SHCNF_IDLIST, 0, 0)
+        ExplorerTools.SHChangeNotify(ExplorerTools.HChangeNotifyEventID.SHCNE_ASSOCCHANGED, ExplorerTools.HChangeNotifyFlags.SHCNF_IDLIST, IntPtr.Zero, IntPtr.Zero)
         RefreshExplorer()
     End Sub
     ''' <summary>
@@ -223,7 +223,7 @@ Public Module Codes
     ''' refreshed.
     ''' </summary>
     Public Sub RefreshExplorer()
-        ExplorerTools.SHChangeNotify(ExplorerTools.HChangeNotifyEventID.SHCNE_ASSOCCHANGED, ExplorerTools.HChangeNotifyFlags.SHCNF_IDLIST, 0, 0)
+        ExplorerTools.SHChangeNotify(ExplorerTools.HChangeNotifyEventID.SHCNE_ASSOCCHANGED, ExplorerTools.HChangeNotifyFlags.SHCNF_IDLIST, IntPtr.Zero, IntPtr.Zero)
 
         Const Obj_Windows As String = "Windows Explorer"
 
