@@ -27,20 +27,20 @@ Partial Public Class Paint
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Dim c As New BorderProperties
-        Dim e As New MaskProperties
-        Dim g As New BackgroundProperties
-        Dim i As New ImageProperties
-        Dim m As New BorderProperties
-        Dim v As New MaskProperties
-        Dim x As New BackgroundProperties
-        Dim y As New ImageProperties
-        Dim ae As New BorderProperties
-        Dim af As New MaskProperties
-        Dim ag As New BackgroundProperties
-        Dim ah As New FontProperties
+        Dim BorderProperties1 As New BorderProperties
+        Dim MaskProperties1 As New MaskProperties
+        Dim BackgroundProperties1 As New BackgroundProperties
+        Dim ImageProperties1 As New ImageProperties
+        Dim BorderProperties2 As New BorderProperties
+        Dim MaskProperties2 As New MaskProperties
+        Dim BackgroundProperties2 As New BackgroundProperties
+        Dim ImageProperties2 As New ImageProperties
+        Dim BorderProperties3 As New BorderProperties
+        Dim MaskProperties3 As New MaskProperties
+        Dim BackgroundProperties3 As New BackgroundProperties
+        Dim FontProperties1 As New FontProperties
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Paint))
-        Dim aj As New BorderProperties
+        Dim BorderProperties4 As New BorderProperties
         Me.tsHome = New System.Windows.Forms.ToolStrip()
         Me.btnNewImage = New System.Windows.Forms.ToolStripButton()
         Me.btnOpenImage = New System.Windows.Forms.ToolStripButton()
@@ -828,7 +828,7 @@ Partial Public Class Paint
         '
         'ucS_Border
         '
-        Me.ucS_Border.BorderProperties = c
+        Me.ucS_Border.BorderProperties = BorderProperties1
         Me.ucS_Border.Dock = System.Windows.Forms.DockStyle.Top
         Me.ucS_Border.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ucS_Border.IsCollapsable = True
@@ -844,7 +844,7 @@ Partial Public Class Paint
         Me.ucS_Mask.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ucS_Mask.IsCollapsable = True
         Me.ucS_Mask.Location = New System.Drawing.Point(0, 78)
-        Me.ucS_Mask.MaskProperties = e
+        Me.ucS_Mask.MaskProperties = MaskProperties1
         Me.ucS_Mask.Name = "ucS_Mask"
         Me.ucS_Mask.Obj = Nothing
         Me.ucS_Mask.Size = New System.Drawing.Size(295, 26)
@@ -852,9 +852,9 @@ Partial Public Class Paint
         '
         'ucS_Background
         '
-        g.BackColor = System.Drawing.SystemColors.Control
-        g.Opacity = 100.0!
-        Me.ucS_Background.BackgroundProperties = g
+        BackgroundProperties1.BackColor = System.Drawing.SystemColors.Control
+        BackgroundProperties1.Opacity = 100.0!
+        Me.ucS_Background.BackgroundProperties = BackgroundProperties1
         Me.ucS_Background.Dock = System.Windows.Forms.DockStyle.Top
         Me.ucS_Background.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ucS_Background.IsCollapsable = True
@@ -868,18 +868,18 @@ Partial Public Class Paint
         '
         Me.ucS_Image.Dock = System.Windows.Forms.DockStyle.Top
         Me.ucS_Image.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        i.Bold = False
-        i.FontColor = System.Drawing.Color.Black
-        i.FontName = "Arial"
-        i.Italic = False
-        i.Margin = New System.Windows.Forms.Padding(0)
-        i.Opacity = 100.0!
-        i.Strikethrough = False
-        i.Stroke = 0.0!
-        i.StrokeColor = System.Drawing.Color.Black
-        i.StrokeOpacity = 100.0!
-        i.Underline = False
-        Me.ucS_Image.ImageProperties = i
+        ImageProperties1.Bold = False
+        ImageProperties1.FontColor = System.Drawing.Color.Black
+        ImageProperties1.FontName = "Arial"
+        ImageProperties1.Italic = False
+        ImageProperties1.Margin = New System.Windows.Forms.Padding(0)
+        ImageProperties1.Opacity = 100.0!
+        ImageProperties1.Strikethrough = False
+        ImageProperties1.Stroke = 0.0!
+        ImageProperties1.StrokeColor = System.Drawing.Color.Black
+        ImageProperties1.StrokeOpacity = 100.0!
+        ImageProperties1.Underline = False
+        Me.ucS_Image.ImageProperties = ImageProperties1
         Me.ucS_Image.IsCollapsable = True
         Me.ucS_Image.Location = New System.Drawing.Point(0, 26)
         Me.ucS_Image.Name = "ucS_Image"
@@ -914,7 +914,7 @@ Partial Public Class Paint
         '
         'ucI_Border
         '
-        Me.ucI_Border.BorderProperties = m
+        Me.ucI_Border.BorderProperties = BorderProperties2
         Me.ucI_Border.Dock = System.Windows.Forms.DockStyle.Top
         Me.ucI_Border.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ucI_Border.IsCollapsable = True
@@ -930,7 +930,7 @@ Partial Public Class Paint
         Me.ucI_Mask.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ucI_Mask.IsCollapsable = True
         Me.ucI_Mask.Location = New System.Drawing.Point(0, 52)
-        Me.ucI_Mask.MaskProperties = v
+        Me.ucI_Mask.MaskProperties = MaskProperties2
         Me.ucI_Mask.Name = "ucI_Mask"
         Me.ucI_Mask.Obj = Nothing
         Me.ucI_Mask.Size = New System.Drawing.Size(295, 26)
@@ -938,9 +938,9 @@ Partial Public Class Paint
         '
         'ucI_Background
         '
-        x.BackColor = System.Drawing.SystemColors.Control
-        x.Opacity = 100.0!
-        Me.ucI_Background.BackgroundProperties = x
+        BackgroundProperties2.BackColor = System.Drawing.SystemColors.Control
+        BackgroundProperties2.Opacity = 100.0!
+        Me.ucI_Background.BackgroundProperties = BackgroundProperties2
         Me.ucI_Background.Dock = System.Windows.Forms.DockStyle.Top
         Me.ucI_Background.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ucI_Background.IsCollapsable = True
@@ -954,18 +954,18 @@ Partial Public Class Paint
         '
         Me.ucI_Image.Dock = System.Windows.Forms.DockStyle.Top
         Me.ucI_Image.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        y.Bold = False
-        y.FontColor = System.Drawing.Color.Black
-        y.FontName = "Arial"
-        y.Italic = False
-        y.Margin = New System.Windows.Forms.Padding(0)
-        y.Opacity = 100.0!
-        y.Strikethrough = False
-        y.Stroke = 0.0!
-        y.StrokeColor = System.Drawing.Color.Black
-        y.StrokeOpacity = 100.0!
-        y.Underline = False
-        Me.ucI_Image.ImageProperties = y
+        ImageProperties2.Bold = False
+        ImageProperties2.FontColor = System.Drawing.Color.Black
+        ImageProperties2.FontName = "Arial"
+        ImageProperties2.Italic = False
+        ImageProperties2.Margin = New System.Windows.Forms.Padding(0)
+        ImageProperties2.Opacity = 100.0!
+        ImageProperties2.Strikethrough = False
+        ImageProperties2.Stroke = 0.0!
+        ImageProperties2.StrokeColor = System.Drawing.Color.Black
+        ImageProperties2.StrokeOpacity = 100.0!
+        ImageProperties2.Underline = False
+        Me.ucI_Image.ImageProperties = ImageProperties2
         Me.ucI_Image.IsCollapsable = True
         Me.ucI_Image.Location = New System.Drawing.Point(0, 0)
         Me.ucI_Image.Name = "ucI_Image"
@@ -991,7 +991,7 @@ Partial Public Class Paint
         '
         'ucT_Border
         '
-        Me.ucT_Border.BorderProperties = ae
+        Me.ucT_Border.BorderProperties = BorderProperties3
         Me.ucT_Border.Dock = System.Windows.Forms.DockStyle.Top
         Me.ucT_Border.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ucT_Border.IsCollapsable = True
@@ -1007,7 +1007,7 @@ Partial Public Class Paint
         Me.ucT_Mask.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ucT_Mask.IsCollapsable = True
         Me.ucT_Mask.Location = New System.Drawing.Point(0, 52)
-        Me.ucT_Mask.MaskProperties = af
+        Me.ucT_Mask.MaskProperties = MaskProperties3
         Me.ucT_Mask.Name = "ucT_Mask"
         Me.ucT_Mask.Obj = Nothing
         Me.ucT_Mask.Size = New System.Drawing.Size(295, 26)
@@ -1015,9 +1015,9 @@ Partial Public Class Paint
         '
         'ucT_Background
         '
-        ag.BackColor = System.Drawing.SystemColors.Control
-        ag.Opacity = 100.0!
-        Me.ucT_Background.BackgroundProperties = ag
+        BackgroundProperties3.BackColor = System.Drawing.SystemColors.Control
+        BackgroundProperties3.Opacity = 100.0!
+        Me.ucT_Background.BackgroundProperties = BackgroundProperties3
         Me.ucT_Background.Dock = System.Windows.Forms.DockStyle.Top
         Me.ucT_Background.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ucT_Background.IsCollapsable = True
@@ -1031,18 +1031,18 @@ Partial Public Class Paint
         '
         Me.ucT_Text.Dock = System.Windows.Forms.DockStyle.Top
         Me.ucT_Text.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        ah.Bold = False
-        ah.FontColor = System.Drawing.Color.Black
-        ah.FontName = "Arial"
-        ah.Italic = False
-        ah.Margin = New System.Windows.Forms.Padding(0)
-        ah.Opacity = 100.0!
-        ah.Strikethrough = False
-        ah.Stroke = 0.0!
-        ah.StrokeColor = System.Drawing.Color.Black
-        ah.StrokeOpacity = 100.0!
-        ah.Underline = False
-        Me.ucT_Text.FontDetails = ah
+        FontProperties1.Bold = False
+        FontProperties1.FontColor = System.Drawing.Color.Black
+        FontProperties1.FontName = "Arial"
+        FontProperties1.Italic = False
+        FontProperties1.Margin = New System.Windows.Forms.Padding(0)
+        FontProperties1.Opacity = 100.0!
+        FontProperties1.Strikethrough = False
+        FontProperties1.Stroke = 0.0!
+        FontProperties1.StrokeColor = System.Drawing.Color.Black
+        FontProperties1.StrokeOpacity = 100.0!
+        FontProperties1.Underline = False
+        Me.ucT_Text.FontDetails = FontProperties1
         Me.ucT_Text.IsCollapsable = True
         Me.ucT_Text.IsOpen = True
         Me.ucT_Text.Location = New System.Drawing.Point(0, 0)
@@ -1320,7 +1320,7 @@ Partial Public Class Paint
         '
         'ucNormalShape
         '
-        Me.ucNormalShape.BorderProperties = aj
+        Me.ucNormalShape.BorderProperties = BorderProperties4
         Me.ucNormalShape.Dock = System.Windows.Forms.DockStyle.Top
         Me.ucNormalShape.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ucNormalShape.IsCollapsable = True
