@@ -22,8 +22,8 @@ Friend Module IconResources
 	Friend ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
 		Get
 			If Object.ReferenceEquals(resourceMan, Nothing) Then
-				Dim e As New Global.System.Resources.ResourceManager(StringResources.GetString(0), GetType(IconResources).Assembly)
-				resourceMan = e
+				Dim temp As New Global.System.Resources.ResourceManager(StringResources.GetString(0), GetType(IconResources).Assembly)
+				resourceMan = temp
 			End If
 			Return resourceMan
 		End Get
@@ -48,8 +48,8 @@ Friend Module IconResources
 	'''</summary>
 	Friend ReadOnly Property _0_percent_16px() As System.Drawing.Bitmap
 		Get
-			Dim c As Object = ResourceManager.GetObject(StringResources.GetString(48), resourceCulture)
-			Return CType(c, System.Drawing.Bitmap)
+			Dim obj As Object = ResourceManager.GetObject(StringResources.GetString(48), resourceCulture)
+			Return CType(obj, System.Drawing.Bitmap)
 		End Get
 	End Property
 
@@ -202,8 +202,8 @@ Friend Module IconResources
 	'''</summary>
 	Friend ReadOnly Property broom_16px() As System.Drawing.Bitmap
 		Get
-			Dim c As Object = ResourceManager.GetObject(StringResources.GetString(508), resourceCulture)
-			Return CType(c, System.Drawing.Bitmap)
+			Dim obj As Object = ResourceManager.GetObject(StringResources.GetString(508), resourceCulture)
+			Return CType(obj, System.Drawing.Bitmap)
 		End Get
 	End Property
 
@@ -212,8 +212,8 @@ Friend Module IconResources
 	'''</summary>
 	Friend ReadOnly Property cancel_16px() As System.Drawing.Bitmap
 		Get
-			Dim c As Object = ResourceManager.GetObject(StringResources.GetString(532), resourceCulture)
-			Return CType(c, System.Drawing.Bitmap)
+			Dim obj As Object = ResourceManager.GetObject(StringResources.GetString(532), resourceCulture)
+			Return CType(obj, System.Drawing.Bitmap)
 		End Get
 	End Property
 
@@ -222,8 +222,8 @@ Friend Module IconResources
 	'''</summary>
 	Friend ReadOnly Property CancelRight() As System.Drawing.Bitmap
 		Get
-			Dim c As Object = ResourceManager.GetObject(StringResources.GetString(558), resourceCulture)
-			Return CType(c, System.Drawing.Bitmap)
+			Dim obj As Object = ResourceManager.GetObject(StringResources.GetString(558), resourceCulture)
+			Return CType(obj, System.Drawing.Bitmap)
 		End Get
 	End Property
 
@@ -232,8 +232,8 @@ Friend Module IconResources
 	'''</summary>
 	Friend ReadOnly Property centre_of_gravity_16px() As System.Drawing.Bitmap
 		Get
-			Dim c As Object = ResourceManager.GetObject(StringResources.GetString(584), resourceCulture)
-			Return CType(c, System.Drawing.Bitmap)
+			Dim obj As Object = ResourceManager.GetObject(StringResources.GetString(584), resourceCulture)
+			Return CType(obj, System.Drawing.Bitmap)
 		End Get
 	End Property
 
@@ -242,8 +242,8 @@ Friend Module IconResources
 	'''</summary>
 	Friend ReadOnly Property checked() As System.Drawing.Bitmap
 		Get
-			Dim c As Object = ResourceManager.GetObject(StringResources.GetString(632), resourceCulture)
-			Return CType(c, System.Drawing.Bitmap)
+			Dim obj As Object = ResourceManager.GetObject(StringResources.GetString(632), resourceCulture)
+			Return CType(obj, System.Drawing.Bitmap)
 		End Get
 	End Property
 
@@ -252,8 +252,8 @@ Friend Module IconResources
 	'''</summary>
 	Friend ReadOnly Property checked_checkbox_16px() As System.Drawing.Bitmap
 		Get
-			Dim c As Object = ResourceManager.GetObject(StringResources.GetString(650), resourceCulture)
-			Return CType(c, System.Drawing.Bitmap)
+			Dim obj As Object = ResourceManager.GetObject(StringResources.GetString(650), resourceCulture)
+			Return CType(obj, System.Drawing.Bitmap)
 		End Get
 	End Property
 
@@ -262,8 +262,8 @@ Friend Module IconResources
 	'''</summary>
 	Friend ReadOnly Property circled_chevron_down_16px() As System.Drawing.Bitmap
 		Get
-			Dim c As Object = ResourceManager.GetObject(StringResources.GetString(696), resourceCulture)
-			Return CType(c, System.Drawing.Bitmap)
+			Dim obj As Object = ResourceManager.GetObject(StringResources.GetString(696), resourceCulture)
+			Return CType(obj, System.Drawing.Bitmap)
 		End Get
 	End Property
 
@@ -272,8 +272,8 @@ Friend Module IconResources
 	'''</summary>
 	Friend ReadOnly Property circled_chevron_left_16px() As System.Drawing.Bitmap
 		Get
-			Dim c As Object = ResourceManager.GetObject(StringResources.GetString(750), resourceCulture)
-			Return CType(c, System.Drawing.Bitmap)
+			Dim obj As Object = ResourceManager.GetObject(StringResources.GetString(750), resourceCulture)
+			Return CType(obj, System.Drawing.Bitmap)
 		End Get
 	End Property
 
@@ -282,8 +282,8 @@ Friend Module IconResources
 	'''</summary>
 	Friend ReadOnly Property circled_chevron_right_16px() As System.Drawing.Bitmap
 		Get
-			Dim c As Object = ResourceManager.GetObject(StringResources.GetString(804), resourceCulture)
-			Return CType(c, System.Drawing.Bitmap)
+			Dim obj As Object = ResourceManager.GetObject(StringResources.GetString(804), resourceCulture)
+			Return CType(obj, System.Drawing.Bitmap)
 		End Get
 	End Property
 
@@ -292,8 +292,8 @@ Friend Module IconResources
 	'''</summary>
 	Friend ReadOnly Property circled_chevron_up_16px() As System.Drawing.Bitmap
 		Get
-			Dim c As Object = ResourceManager.GetObject(StringResources.GetString(860), resourceCulture)
-			Return CType(c, System.Drawing.Bitmap)
+			Dim obj As Object = ResourceManager.GetObject(StringResources.GetString(860), resourceCulture)
+			Return CType(obj, System.Drawing.Bitmap)
 		End Get
 	End Property
 
@@ -338,8 +338,8 @@ Friend Module IconResources
 	'''</summary>
 	Friend ReadOnly Property Collapse() As System.Drawing.Bitmap
 		Get
-			Dim c As Object = ResourceManager.GetObject(StringResources.GetString(982), resourceCulture)
-			Return CType(c, System.Drawing.Bitmap)
+			Dim obj As Object = ResourceManager.GetObject(StringResources.GetString(982), resourceCulture)
+			Return CType(obj, System.Drawing.Bitmap)
 		End Get
 	End Property
 
@@ -348,8 +348,8 @@ Friend Module IconResources
 	'''</summary>
 	Friend ReadOnly Property crop_16px() As System.Drawing.Bitmap
 		Get
-			Dim c As Object = ResourceManager.GetObject(StringResources.GetString(1002), resourceCulture)
-			Return CType(c, System.Drawing.Bitmap)
+			Dim obj As Object = ResourceManager.GetObject(StringResources.GetString(1002), resourceCulture)
+			Return CType(obj, System.Drawing.Bitmap)
 		End Get
 	End Property
 
@@ -358,8 +358,8 @@ Friend Module IconResources
 	'''</summary>
 	Friend ReadOnly Property CropIcon() As System.Drawing.Icon
 		Get
-			Dim c As Object = ResourceManager.GetObject(StringResources.GetString(1024), resourceCulture)
-			Return CType(c, System.Drawing.Icon)
+			Dim obj As Object = ResourceManager.GetObject(StringResources.GetString(1024), resourceCulture)
+			Return CType(obj, System.Drawing.Icon)
 		End Get
 	End Property
 
@@ -368,8 +368,8 @@ Friend Module IconResources
 	'''</summary>
 	Friend ReadOnly Property ellipse_16px() As System.Drawing.Bitmap
 		Get
-			Dim c As Object = ResourceManager.GetObject(StringResources.GetString(1044), resourceCulture)
-			Return CType(c, System.Drawing.Bitmap)
+			Dim obj As Object = ResourceManager.GetObject(StringResources.GetString(1044), resourceCulture)
+			Return CType(obj, System.Drawing.Bitmap)
 		End Get
 	End Property
 
@@ -378,8 +378,8 @@ Friend Module IconResources
 	'''</summary>
 	Friend ReadOnly Property Expand() As System.Drawing.Bitmap
 		Get
-			Dim c As Object = ResourceManager.GetObject(StringResources.GetString(1072), resourceCulture)
-			Return CType(c, System.Drawing.Bitmap)
+			Dim obj As Object = ResourceManager.GetObject(StringResources.GetString(1072), resourceCulture)
+			Return CType(obj, System.Drawing.Bitmap)
 		End Get
 	End Property
 
@@ -388,8 +388,8 @@ Friend Module IconResources
 	'''</summary>
 	Friend ReadOnly Property eye_16px() As System.Drawing.Bitmap
 		Get
-			Dim c As Object = ResourceManager.GetObject(StringResources.GetString(1088), resourceCulture)
-			Return CType(c, System.Drawing.Bitmap)
+			Dim obj As Object = ResourceManager.GetObject(StringResources.GetString(1088), resourceCulture)
+			Return CType(obj, System.Drawing.Bitmap)
 		End Get
 	End Property
 
@@ -398,8 +398,8 @@ Friend Module IconResources
 	'''</summary>
 	Friend ReadOnly Property eye_30px() As System.Drawing.Bitmap
 		Get
-			Dim c As Object = ResourceManager.GetObject(StringResources.GetString(1108), resourceCulture)
-			Return CType(c, System.Drawing.Bitmap)
+			Dim obj As Object = ResourceManager.GetObject(StringResources.GetString(1108), resourceCulture)
+			Return CType(obj, System.Drawing.Bitmap)
 		End Get
 	End Property
 
@@ -408,8 +408,8 @@ Friend Module IconResources
 	'''</summary>
 	Friend ReadOnly Property invisible_16px() As System.Drawing.Bitmap
 		Get
-			Dim c As Object = ResourceManager.GetObject(StringResources.GetString(1128), resourceCulture)
-			Return CType(c, System.Drawing.Bitmap)
+			Dim obj As Object = ResourceManager.GetObject(StringResources.GetString(1128), resourceCulture)
+			Return CType(obj, System.Drawing.Bitmap)
 		End Get
 	End Property
 
@@ -418,8 +418,8 @@ Friend Module IconResources
 	'''</summary>
 	Friend ReadOnly Property invisible_30px() As System.Drawing.Bitmap
 		Get
-			Dim c As Object = ResourceManager.GetObject(StringResources.GetString(1160), resourceCulture)
-			Return CType(c, System.Drawing.Bitmap)
+			Dim obj As Object = ResourceManager.GetObject(StringResources.GetString(1160), resourceCulture)
+			Return CType(obj, System.Drawing.Bitmap)
 		End Get
 	End Property
 
@@ -428,8 +428,8 @@ Friend Module IconResources
 	'''</summary>
 	Friend ReadOnly Property Layer() As System.Drawing.Bitmap
 		Get
-			Dim c As Object = ResourceManager.GetObject(StringResources.GetString(1192), resourceCulture)
-			Return CType(c, System.Drawing.Bitmap)
+			Dim obj As Object = ResourceManager.GetObject(StringResources.GetString(1192), resourceCulture)
+			Return CType(obj, System.Drawing.Bitmap)
 		End Get
 	End Property
 
@@ -438,8 +438,8 @@ Friend Module IconResources
 	'''</summary>
 	Friend ReadOnly Property line_16px() As System.Drawing.Bitmap
 		Get
-			Dim c As Object = ResourceManager.GetObject(StringResources.GetString(1206), resourceCulture)
-			Return CType(c, System.Drawing.Bitmap)
+			Dim obj As Object = ResourceManager.GetObject(StringResources.GetString(1206), resourceCulture)
+			Return CType(obj, System.Drawing.Bitmap)
 		End Get
 	End Property
 
@@ -448,8 +448,8 @@ Friend Module IconResources
 	'''</summary>
 	Friend ReadOnly Property magazine_16px() As System.Drawing.Bitmap
 		Get
-			Dim c As Object = ResourceManager.GetObject(StringResources.GetString(1228), resourceCulture)
-			Return CType(c, System.Drawing.Bitmap)
+			Dim obj As Object = ResourceManager.GetObject(StringResources.GetString(1228), resourceCulture)
+			Return CType(obj, System.Drawing.Bitmap)
 		End Get
 	End Property
 
@@ -458,8 +458,8 @@ Friend Module IconResources
 	'''</summary>
 	Friend ReadOnly Property NoMask() As System.Drawing.Bitmap
 		Get
-			Dim c As Object = ResourceManager.GetObject(StringResources.GetString(1258), resourceCulture)
-			Return CType(c, System.Drawing.Bitmap)
+			Dim obj As Object = ResourceManager.GetObject(StringResources.GetString(1258), resourceCulture)
+			Return CType(obj, System.Drawing.Bitmap)
 		End Get
 	End Property
 
@@ -468,8 +468,8 @@ Friend Module IconResources
 	'''</summary>
 	Friend ReadOnly Property ok_16px() As System.Drawing.Bitmap
 		Get
-			Dim c As Object = ResourceManager.GetObject(StringResources.GetString(1274), resourceCulture)
-			Return CType(c, System.Drawing.Bitmap)
+			Dim obj As Object = ResourceManager.GetObject(StringResources.GetString(1274), resourceCulture)
+			Return CType(obj, System.Drawing.Bitmap)
 		End Get
 	End Property
 
@@ -478,8 +478,8 @@ Friend Module IconResources
 	'''</summary>
 	Friend ReadOnly Property opacity_16px() As System.Drawing.Bitmap
 		Get
-			Dim c As Object = ResourceManager.GetObject(StringResources.GetString(1292), resourceCulture)
-			Return CType(c, System.Drawing.Bitmap)
+			Dim obj As Object = ResourceManager.GetObject(StringResources.GetString(1292), resourceCulture)
+			Return CType(obj, System.Drawing.Bitmap)
 		End Get
 	End Property
 
@@ -488,8 +488,8 @@ Friend Module IconResources
 	'''</summary>
 	Friend ReadOnly Property padlock_open_small() As System.Drawing.Bitmap
 		Get
-			Dim c As Object = ResourceManager.GetObject(StringResources.GetString(1320), resourceCulture)
-			Return CType(c, System.Drawing.Bitmap)
+			Dim obj As Object = ResourceManager.GetObject(StringResources.GetString(1320), resourceCulture)
+			Return CType(obj, System.Drawing.Bitmap)
 		End Get
 	End Property
 
@@ -498,8 +498,8 @@ Friend Module IconResources
 	'''</summary>
 	Friend ReadOnly Property padlock_small() As System.Drawing.Bitmap
 		Get
-			Dim c As Object = ResourceManager.GetObject(StringResources.GetString(1360), resourceCulture)
-			Return CType(c, System.Drawing.Bitmap)
+			Dim obj As Object = ResourceManager.GetObject(StringResources.GetString(1360), resourceCulture)
+			Return CType(obj, System.Drawing.Bitmap)
 		End Get
 	End Property
 
@@ -508,8 +508,8 @@ Friend Module IconResources
 	'''</summary>
 	Friend ReadOnly Property Picture() As System.Drawing.Bitmap
 		Get
-			Dim c As Object = ResourceManager.GetObject(StringResources.GetString(1390), resourceCulture)
-			Return CType(c, System.Drawing.Bitmap)
+			Dim obj As Object = ResourceManager.GetObject(StringResources.GetString(1390), resourceCulture)
+			Return CType(obj, System.Drawing.Bitmap)
 		End Get
 	End Property
 
@@ -518,8 +518,8 @@ Friend Module IconResources
 	'''</summary>
 	Friend ReadOnly Property picture_16px() As System.Drawing.Bitmap
 		Get
-			Dim c As Object = ResourceManager.GetObject(StringResources.GetString(1408), resourceCulture)
-			Return CType(c, System.Drawing.Bitmap)
+			Dim obj As Object = ResourceManager.GetObject(StringResources.GetString(1408), resourceCulture)
+			Return CType(obj, System.Drawing.Bitmap)
 		End Get
 	End Property
 
@@ -528,8 +528,8 @@ Friend Module IconResources
 	'''</summary>
 	Friend ReadOnly Property rectangle_16px() As System.Drawing.Bitmap
 		Get
-			Dim c As Object = ResourceManager.GetObject(StringResources.GetString(1436), resourceCulture)
-			Return CType(c, System.Drawing.Bitmap)
+			Dim obj As Object = ResourceManager.GetObject(StringResources.GetString(1436), resourceCulture)
+			Return CType(obj, System.Drawing.Bitmap)
 		End Get
 	End Property
 
@@ -538,8 +538,8 @@ Friend Module IconResources
 	'''</summary>
 	Friend ReadOnly Property refresh_16px() As System.Drawing.Bitmap
 		Get
-			Dim c As Object = ResourceManager.GetObject(StringResources.GetString(1468), resourceCulture)
-			Return CType(c, System.Drawing.Bitmap)
+			Dim obj As Object = ResourceManager.GetObject(StringResources.GetString(1468), resourceCulture)
+			Return CType(obj, System.Drawing.Bitmap)
 		End Get
 	End Property
 
@@ -548,8 +548,8 @@ Friend Module IconResources
 	'''</summary>
 	Friend ReadOnly Property rename_16px() As System.Drawing.Bitmap
 		Get
-			Dim c As Object = ResourceManager.GetObject(StringResources.GetString(1496), resourceCulture)
-			Return CType(c, System.Drawing.Bitmap)
+			Dim obj As Object = ResourceManager.GetObject(StringResources.GetString(1496), resourceCulture)
+			Return CType(obj, System.Drawing.Bitmap)
 		End Get
 	End Property
 
@@ -558,8 +558,8 @@ Friend Module IconResources
 	'''</summary>
 	Friend ReadOnly Property rotate_left_16px() As System.Drawing.Bitmap
 		Get
-			Dim c As Object = ResourceManager.GetObject(StringResources.GetString(1522), resourceCulture)
-			Return CType(c, System.Drawing.Bitmap)
+			Dim obj As Object = ResourceManager.GetObject(StringResources.GetString(1522), resourceCulture)
+			Return CType(obj, System.Drawing.Bitmap)
 		End Get
 	End Property
 
@@ -568,8 +568,8 @@ Friend Module IconResources
 	'''</summary>
 	Friend ReadOnly Property rotate_right_16px() As System.Drawing.Bitmap
 		Get
-			Dim c As Object = ResourceManager.GetObject(StringResources.GetString(1558), resourceCulture)
-			Return CType(c, System.Drawing.Bitmap)
+			Dim obj As Object = ResourceManager.GetObject(StringResources.GetString(1558), resourceCulture)
+			Return CType(obj, System.Drawing.Bitmap)
 		End Get
 	End Property
 
@@ -578,8 +578,8 @@ Friend Module IconResources
 	'''</summary>
 	Friend ReadOnly Property RotateLess_16px___Copy() As System.Drawing.Bitmap
 		Get
-			Dim c As Object = ResourceManager.GetObject(StringResources.GetString(1596), resourceCulture)
-			Return CType(c, System.Drawing.Bitmap)
+			Dim obj As Object = ResourceManager.GetObject(StringResources.GetString(1596), resourceCulture)
+			Return CType(obj, System.Drawing.Bitmap)
 		End Get
 	End Property
 
@@ -588,8 +588,8 @@ Friend Module IconResources
 	'''</summary>
 	Friend ReadOnly Property RotateMore_16px() As System.Drawing.Bitmap
 		Get
-			Dim c As Object = ResourceManager.GetObject(StringResources.GetString(1644), resourceCulture)
-			Return CType(c, System.Drawing.Bitmap)
+			Dim obj As Object = ResourceManager.GetObject(StringResources.GetString(1644), resourceCulture)
+			Return CType(obj, System.Drawing.Bitmap)
 		End Get
 	End Property
 
@@ -598,8 +598,8 @@ Friend Module IconResources
 	'''</summary>
 	Friend ReadOnly Property Text() As System.Drawing.Bitmap
 		Get
-			Dim c As Object = ResourceManager.GetObject(StringResources.GetString(1678), resourceCulture)
-			Return CType(c, System.Drawing.Bitmap)
+			Dim obj As Object = ResourceManager.GetObject(StringResources.GetString(1678), resourceCulture)
+			Return CType(obj, System.Drawing.Bitmap)
 		End Get
 	End Property
 
@@ -608,8 +608,8 @@ Friend Module IconResources
 	'''</summary>
 	Friend ReadOnly Property triangle_16px() As System.Drawing.Bitmap
 		Get
-			Dim c As Object = ResourceManager.GetObject(StringResources.GetString(1690), resourceCulture)
-			Return CType(c, System.Drawing.Bitmap)
+			Dim obj As Object = ResourceManager.GetObject(StringResources.GetString(1690), resourceCulture)
+			Return CType(obj, System.Drawing.Bitmap)
 		End Get
 	End Property
 
@@ -618,8 +618,8 @@ Friend Module IconResources
 	'''</summary>
 	Friend ReadOnly Property unchecked() As System.Drawing.Bitmap
 		Get
-			Dim c As Object = ResourceManager.GetObject(StringResources.GetString(1720), resourceCulture)
-			Return CType(c, System.Drawing.Bitmap)
+			Dim obj As Object = ResourceManager.GetObject(StringResources.GetString(1720), resourceCulture)
+			Return CType(obj, System.Drawing.Bitmap)
 		End Get
 	End Property
 End Module
