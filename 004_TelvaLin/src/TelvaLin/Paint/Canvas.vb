@@ -165,14 +165,14 @@ Partial Public Class Canvas
         '
         'SelectToolStripMenuItem
         '
-        Me.SelectToolStripMenuItem.Image = CType(PaintIconResources.IconResources.checked_checkbox_16px, System.Drawing.Image)
+        Me.SelectToolStripMenuItem.Image = PaintIconResources.IconResources.checked_checkbox_16px
         Me.SelectToolStripMenuItem.Name = StringResources.GetString(17456)
         Me.SelectToolStripMenuItem.Size = New System.Drawing.Size(278, 22)
         Me.SelectToolStripMenuItem.Text = StringResources.GetString(16788)
         '
         'ClearSelectionToolStripMenuItem
         '
-        Me.ClearSelectionToolStripMenuItem.Image = CType(PaintIconResources.IconResources.broom_16px, System.Drawing.Image)
+        Me.ClearSelectionToolStripMenuItem.Image = PaintIconResources.IconResources.broom_16px
         Me.ClearSelectionToolStripMenuItem.Name = StringResources.GetString(17506)
         Me.ClearSelectionToolStripMenuItem.Size = New System.Drawing.Size(278, 22)
         Me.ClearSelectionToolStripMenuItem.Text = StringResources.GetString(17572)
@@ -354,21 +354,21 @@ Partial Public Class Canvas
         '
         'MoveCoverToFrontToolStripMenuItem
         '
-        Me.MoveCoverToFrontToolStripMenuItem.Image = CType(PaintIconResources.IconResources.magazine_16px, System.Drawing.Image)
+        Me.MoveCoverToFrontToolStripMenuItem.Image = PaintIconResources.IconResources.magazine_16px
         Me.MoveCoverToFrontToolStripMenuItem.Name = StringResources.GetString(20616)
         Me.MoveCoverToFrontToolStripMenuItem.Size = New System.Drawing.Size(278, 22)
         Me.MoveCoverToFrontToolStripMenuItem.Text = StringResources.GetString(20686)
         '
         'ApplyCoverTransparencyToolStripMenuItem
         '
-        Me.ApplyCoverTransparencyToolStripMenuItem.Image = CType(PaintIconResources.IconResources.opacity_16px, System.Drawing.Image)
+        Me.ApplyCoverTransparencyToolStripMenuItem.Image = PaintIconResources.IconResources.opacity_16px
         Me.ApplyCoverTransparencyToolStripMenuItem.Name = StringResources.GetString(20750)
         Me.ApplyCoverTransparencyToolStripMenuItem.Size = New System.Drawing.Size(278, 22)
         Me.ApplyCoverTransparencyToolStripMenuItem.Text = StringResources.GetString(20832)
         '
         'RemoveCoverTransparencyToolStripMenuItem
         '
-        Me.RemoveCoverTransparencyToolStripMenuItem.Image = CType(PaintIconResources.IconResources.opacity_16px, System.Drawing.Image)
+        Me.RemoveCoverTransparencyToolStripMenuItem.Image = PaintIconResources.IconResources.opacity_16px
         Me.RemoveCoverTransparencyToolStripMenuItem.Name = StringResources.GetString(20906)
         Me.RemoveCoverTransparencyToolStripMenuItem.Size = New System.Drawing.Size(278, 22)
         Me.RemoveCoverTransparencyToolStripMenuItem.Text = StringResources.GetString(20990)
