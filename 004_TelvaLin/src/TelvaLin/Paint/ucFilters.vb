@@ -146,7 +146,7 @@ Public Class ucFilters
 
     End Sub
 
-    Private Sub tbTransparency_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles tbOpacity.ValueChanged
+    Private Sub tbOpacity_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles tbOpacity.ValueChanged
 
         If Me.m_Obj IsNot Nothing Then
             Me.m_Obj.Opacity = tbOpacity.Value / 100

@@ -48,7 +48,7 @@ Partial Public Class ucPolygonShapes
         End If
         _setProperty = False
     End Sub
-    Private Sub btnCancel_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Label6.Click
+    Private Sub Header_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Label6.Click
 
         ' Only asks the host to close and leaves BorderProperties as it is.
         RaiseEvent CloseMe(Me, New EventArgs)
@@ -148,7 +148,7 @@ Partial Public Class ucPolygonShapes
     End Sub
 
 
-    Private Sub btnCancel_Click_1(ByVal sender As Object, ByVal e As EventArgs) Handles btnCancel.Click
+    Private Sub btnCancel_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnCancel.Click
         cpcBorder.SelectedColor = Color.Transparent
         cpcFill.SelectedColor = Color.Transparent
         ColorChanged(Me, New ColorEventArgs(Color.Transparent))
