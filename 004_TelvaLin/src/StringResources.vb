@@ -1,5 +1,5 @@
 ''' <summary>
-''' STAND-IN. The first commit calls an obfuscator's string table whose data is not in the project.
+''' STAND-IN. Canvas and IconResources call an obfuscator's string table whose data is not in the project.
 ''' This class decodes nothing: for each id it returns an opaque token, the id as text
 ''' (GetString(17048) gives "17048"). Names, texts and resource keys that use it show these tokens.
 ''' </summary>
