@@ -110,8 +110,8 @@ Partial Public Class ucPolygonShapes
             Exit Sub
         End If
         If BorderProperties IsNot Nothing Then
-            BorderProperties.Opacity = CInt(tbOpacity.Value)
-            BorderProperties.BorderSize = CInt(tbSize.Value)
+            BorderProperties.Opacity = tbOpacity.Value
+            BorderProperties.BorderSize = tbSize.Value
             RaiseEvent BorderDetailsChanged(Me, New EventArgs)
         End If
     End Sub
