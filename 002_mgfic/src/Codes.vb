@@ -232,13 +232,13 @@ Public Module Codes
         Dim ShellWindowsInstance As Object = Activator.CreateInstance(ShellWindows)
         Dim windows As Object = ShellWindows.InvokeMember("Windows", Reflection.BindingFlags.InvokeMethod, Nothing, ShellWindowsInstance, New Object() {})
         Dim windowsType As Type = windows.GetType
-        Dim i As Object = windowsType.InvokeMember("Count", Reflection.BindingFlags.GetProperty, Nothing, windows, Nothing)
+        Dim count As Object = windowsType.InvokeMember("Count", Reflection.BindingFlags.GetProperty, Nothing, windows, Nothing)
 
-        If CInt(i) = 0 Then
+        If CInt(count) = 0 Then
             Exit Sub
         End If
 
-        For d As Integer = 0 To CInt(i) - 1
+        For d As Integer = 0 To CInt(count) - 1
 
             ' One window that fails or closes mid-loop does not stop the rest from refreshing.
             Try
