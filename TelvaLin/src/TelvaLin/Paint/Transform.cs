@@ -674,37 +674,6 @@ namespace TelvaLin.Paint
 			return CreateTransform(ref SrcPic, ref xCorner, ref yCorner, CallBackFunc, BgColor);
 		}
 	}
-
-	[DesignerGenerated()]
-	public class XtraForm1 : DevExpress.XtraEditors.XtraForm
-	{
-		private IContainer components;
-
-		public XtraForm1()
-		{
-			InitializeComponent();
-		}
-
-		[DebuggerNonUserCode()]
-		protected override void Dispose(bool disposing)
-		{
-			if (disposing && components is object)
-				components.Dispose();
-			base.Dispose(disposing);
-		}
-
-		[DebuggerStepThrough()]
-		private void InitializeComponent()
-		{
-			SuspendLayout();
-			AutoScaleDimensions = new SizeF(6.0f, 13.0f);
-			AutoScaleMode = AutoScaleMode.Font;
-			ClientSize = new Size(290, 268);
-			Name = "XtraForm1";
-			Text = "XtraForm1";
-			ResumeLayout(false);
-		}
-	}
 	/// <summary>
 	/// Receives progress from 0 to 1; return true to cancel.
 	/// </summary>
