@@ -73,7 +73,7 @@ Public Partial Class ucColorPicker
         End Set
     End Property
 
-    Private Sub btnColor_Click(ByVal c As Object, ByVal e As System.EventArgs) Handles btnColor.Click
+    Private Sub btnColor_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnColor.Click
         ' The eyedrop picker is lined up with the button before it is opened.
         ecpColor.Left = btnColor.Location.X
         ecpColor.Top = btnColor.Top
@@ -81,12 +81,12 @@ Public Partial Class ucColorPicker
         ecpColor.UpdateColor()
     End Sub
 
-    Private Sub ecpColor_ColorChanged(ByVal c As Object, ByVal e As System.EventArgs) Handles ecpColor.ColorChanged
+    Private Sub ecpColor_ColorChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ecpColor.ColorChanged
         'Raisevent
         btnColor.BackColor = ecpColor.SelectedColor
         RaiseEvent ColorChanged(Me, New ColorEventArgs(ecpColor.SelectedColor))
     End Sub
-    Private Sub chkTransparent_CheckedChanged(ByVal c As Object, ByVal e As System.EventArgs) Handles chkTransparent.CheckedChanged
+    Private Sub chkTransparent_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkTransparent.CheckedChanged
         ' Toggling the check box raises no ColorChanged event.
         If chkTransparent.Checked = True Then
             btnColor.BackColor = Color.Transparent
@@ -108,7 +108,7 @@ Public Partial Class ucColorPicker
         If _obj IsNot Nothing Then btnColor.BackColor = _obj.aColor
     End Sub
 
-    Private Sub tmcolor_Tick(ByVal c As Object, ByVal e As System.EventArgs)
+    Private Sub tmcolor_Tick(ByVal sender As Object, ByVal e As System.EventArgs)
     End Sub
 End Class
 End Namespace

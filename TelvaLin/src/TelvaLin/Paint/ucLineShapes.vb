@@ -68,7 +68,7 @@ Partial Public Class ucLineShapes
         End With
     End Sub
 
-    Private Sub Changed_BorderColor(ByVal c As System.Object, ByVal e As System.EventArgs) Handles cpcColor.ColorChanged
+    Private Sub Changed_BorderColor(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cpcColor.ColorChanged
         ' Until properties are assigned, control changes are ignored and no change event is
         ' raised.
         If _borderProperties Is Nothing Then Exit Sub
@@ -76,14 +76,14 @@ Partial Public Class ucLineShapes
         RaiseEvent BorderDetailsChanged(Me, "BorderColor")
     End Sub
 
-    Private Sub txtOpacity_TextChanged(ByVal c As System.Object, ByVal e As System.EventArgs) Handles txtOpacity.TextChanged, tbOpacity.ValueChanged
+    Private Sub txtOpacity_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtOpacity.TextChanged, tbOpacity.ValueChanged
         If _borderProperties Is Nothing Then Exit Sub
         ' This converts back from the 0 to 100 track bar scale, so a value of 40 is stored as 0.4.
         _borderProperties.BorderTransparency = Me.tbOpacity.Value / 100
         RaiseEvent BorderDetailsChanged(Me, "BorderTransparency")
     End Sub
 
-    Private Sub txtSize_LostFocus(ByVal c As System.Object, ByVal e As System.EventArgs) Handles txtSize.LostFocus, tbSize.ValueChanged
+    Private Sub txtSize_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSize.LostFocus, tbSize.ValueChanged
         If _borderProperties Is Nothing Then Exit Sub
         _borderProperties.BorderSize = Me.tbSize.Value
         RaiseEvent BorderDetailsChanged(Me, "BorderSize")
@@ -95,14 +95,14 @@ Partial Public Class ucLineShapes
         RaiseEvent BorderDetailsChanged(Me, "FillColor")
     End Sub
 
-    Private Sub lineArrowStyle_Changed(ByVal c As System.Object, ByVal e As System.EventArgs) Handles cpLineType.SelectedIndexChanged
+    Private Sub lineArrowStyle_Changed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cpLineType.SelectedIndexChanged
 
         If _borderProperties Is Nothing Then Exit Sub
         Me._borderProperties.LineType = Me.cpLineType.SelectedItem
         RaiseEvent BorderDetailsChanged(Me, "LineType")
     End Sub
 
-    Private Sub lineStartArrowStyle_Changed(ByVal c As System.Object, ByVal e As System.EventArgs) Handles cbcStartCap.SelectedIndexChanged
+    Private Sub lineStartArrowStyle_Changed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbcStartCap.SelectedIndexChanged
 
         If _borderProperties Is Nothing Then Exit Sub
         Me._borderProperties.StartLineCap = Me.cbcStartCap.SelectedItem
@@ -110,7 +110,7 @@ Partial Public Class ucLineShapes
     End Sub
 
 
-    Private Sub lineEndArrowStyle_Changed(ByVal c As System.Object, ByVal e As System.EventArgs) Handles cbEndCap.SelectedIndexChanged
+    Private Sub lineEndArrowStyle_Changed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbEndCap.SelectedIndexChanged
 
         If _borderProperties Is Nothing Then Exit Sub
         Me._borderProperties.EndLineCap = Me.cbEndCap.SelectedItem
@@ -128,7 +128,7 @@ Partial Public Class ucLineShapes
     Public Sub Collapse()
     End Sub
 
-    Private Sub ClearColor_Click(ByVal c As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
+    Private Sub ClearColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         If _borderProperties Is Nothing Then Exit Sub
         _borderProperties.BorderColor = Color.Transparent
         Me.cpcColor.SelectedColor = Color.Transparent
@@ -139,24 +139,24 @@ Partial Public Class ucLineShapes
         RaiseEvent BorderDetailsChanged(Me, "BorderColor")
     End Sub
 
-    Private Sub Header_Click(ByVal c As System.Object, ByVal e As System.EventArgs) Handles Label6.Click
+    Private Sub Header_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label6.Click
         Me._collapse = True
     End Sub
 
-    Private Sub ClearBorder_Click(ByVal c As System.Object, ByVal e As System.EventArgs)
+    Private Sub ClearBorder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         If _borderProperties Is Nothing Then Exit Sub
         _borderProperties.BorderColor = Color.Transparent
         ' Unlike ClearColor_Click, this leaves the color picker showing its old color.
         Me.FillColorChanged(Color.Transparent)
         RaiseEvent BorderDetailsChanged(Me, "BorderColor")
     End Sub
-    Private Sub ChangeArrowColor(ByVal c As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub ChangeArrowColor(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
         If Me._borderProperties Is Nothing Then Exit Sub
         Me._borderProperties.ArrowColor = Me.cpcColor.SelectedColor
         RaiseEvent BorderDetailsChanged(Me, "ArrowColor")
     End Sub
 
-    Private Sub ArrowColor_MouseUp(ByVal c As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub ArrowColor_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
         If Me._borderProperties Is Nothing Then Exit Sub
         Me._borderProperties.ArrowColor = Me.cpcColor.SelectedColor
         RaiseEvent BorderDetailsChanged(Me, "ArrowColor")

@@ -43,7 +43,7 @@ Partial Public Class ucObjects
     ''' <summary>
     ''' MultiSelect is off, so at most one item is selected and only item 0 is read.
     ''' </summary>
-    Private Sub lvItems_Click(ByVal c As Object, ByVal e As System.EventArgs) Handles lvItems.Click
+    Private Sub lvItems_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lvItems.Click
         ' A click can land on empty space in the list with nothing selected, so no event is raised
         ' then.
         If lvItems.SelectedItems.Count > 0 Then
@@ -55,13 +55,13 @@ Partial Public Class ucObjects
     ''' SelectionChangeCommitted fires only on a user pick, so setting the selection in code does
     ''' not reload the list.
     ''' </summary>
-    Private Sub cbPath_SelectionChangeCommitted(ByVal c As Object, ByVal e As System.EventArgs) Handles cbPath.SelectionChangeCommitted
+    Private Sub cbPath_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbPath.SelectionChangeCommitted
         If cbPath.SelectedItem IsNot Nothing Then
             LoadFiles(cbPath.SelectedItem.ToString)
         End If
     End Sub
 
-    Private Sub ucObjects_Load(ByVal c As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub ucObjects_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Load files
         LoadFiles(_sPath)
     End Sub
